@@ -123,7 +123,7 @@ Partial Public Class Form1
             res.ApplyResources(c, c.Name)
             ApplyResouce(c, res)
             ' ToolStrip items are not in Controls, so they go through their own overload.
-            If c.GetType.IsSubclassOf(GetType(ToolStrip)) Then
+            If TypeOf c Is ToolStrip Then
                 ApplyResouce(DirectCast(c, ToolStrip), res)
             End If
             If TypeOf (c) Is ComboBox Then

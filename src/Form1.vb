@@ -32,12 +32,10 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents COMToolStripMenuItem As System.Windows.Forms.ToolStripComboBox
     ''' <summary>
-    ''' SerialPort raises DataReceived, ErrorReceived and PinChanged on a thread-pool thread, not
-    ''' the UI thread. Handlers must use Invoke or BeginInvoke before touching any control on this
-    ''' form. Only one process can have a COM port open, and Open throws UnauthorizedAccessException
-    ''' when another program holds it.
+    ''' MonoSerialPort (stubs/MonoSerialPort.vb) raises DataReceived on the UI thread from a timer,
+    ''' because Mono's SerialPort never raises it; DiscardNull there is stored only.
     ''' </summary>
-    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPort1 As MonoSerialPort
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
