@@ -563,8 +563,324 @@ Partial Public Class Form1
                 CheckBox_FRShield.Checked = True
             End If
             n_addr = 3200 + 55
+            ' F_Type_Mode is cleared, as when a file is opened, so the mode's presets do not
+            ' overwrite the range and spread values just read.
+            F_Type_Mode = False
             ComboBoxSpread_Type_Mode.SelectedIndex = Channel_Data_Byte(n_addr)
+            F_Type_Mode = True
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills Channel_Data_Byte from the form before a write: the inverse of Channel_Data_Read,
+    ''' with the same three branches. Bits the read does not show keep their old value, except in
+    ''' channel records, which are rebuilt whole.
+    ''' </summary>
+    Public Sub Channel_Data_Write()
+        Dim n_addr As Integer
+        Dim n As Integer
+        Dim i As Integer
+        Dim rx As Double
+        Dim tx As Double
+        Dim s As String
+
+        If F_Debugging = False Then
+            If F_WriteParrword = False Then
+                ' The VFO record at 3376, laid out like a channel record; its offset is at 3256.
+                Channel_Freq_Write(C_FRAddress, CDbl(TextBox接收频率.Text))
+                Channel_Freq_Write(C_FRAddress + 4, CDbl(TextBox发射频率.Text))
+                CTCSS_DCS_Freq_Write(C_FRAddress + 8, ComboBox亚音频解码.Text)
+                CTCSS_DCS_Freq_Write(C_FRAddress + 10, ComboBox亚音频编码.Text)
+                CH_Flag_Write(C_FRAddress, ComboBox繁忙禁发.SelectedIndex, ComboBox宽窄带.SelectedIndex, ComboBox扫描添加.SelectedIndex,
+                              ComboBox发射功率.SelectedIndex, ComboBoxDTMF.SelectedIndex, ComboBox倒频.SelectedIndex, ComboBox差频方向.SelectedIndex)
+                SFT_Freq_Write(C_OFFSETAddress, CDbl(TextBox差频值.Text))
+
+                ' A channel without a receive frequency is erased: record and name all FF, in-use
+                ' and scan-add bits cleared. Val gives 0 for an empty transmit cell, read back as "".
+                For i = 0 To CHSUM - 1 Step 1
+                    n_addr = i * 16 + C_CHAddress
+                    If "" = DataGridView1.Item("Column接收频率", i).Value() Then
+                        For n = 0 To 15 Step 1
+                            Channel_Data_Byte(n_addr + n) = &HFF
+                        Next
+                        For n = 0 To 7 Step 1
+                            Channel_Data_Byte(i * 8 + C_CHNameAddress + n) = &HFF
+                        Next
+                        CHStatus_Write(i, "删除", C_CHSaveTabAddress)
+                    Else
+                        rx = Val(DataGridView1.Item("Column接收频率", i).Value())
+                        tx = Val(DataGridView1.Item("Column发射频率", i).Value())
+                        Channel_Freq_Write(n_addr, rx)
+                        Channel_Freq_Write(n_addr + 4, tx)
+                        CTCSS_DCS_Freq_Write(n_addr + 8, DataGridView1.Item("Column亚音频解码", i).Value())
+                        CTCSS_DCS_Freq_Write(n_addr + 10, DataGridView1.Item("Column亚音频编码", i).Value())
+                        CH_Flag_Write(n_addr, Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", i).Value()),
+                                      Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", i).Value()),
+                                      Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value()),
+                                      Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", i).Value()),
+                                      ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", i).Value()),
+                                      Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", i).Value()), Get_SFT_Flag(rx, tx))
+                        Channel_Data_Byte(n_addr + 14) = &HFF
+                        Channel_Data_Byte(n_addr + 15) = &HFF
+                        ' Six name characters, then two FF bytes.
+                        Text6_Write(i * 8 + C_CHNameAddress, DataGridView1.Item("Column信道别名", i).Value())
+                        Channel_Data_Byte(i * 8 + C_CHNameAddress + 6) = &HFF
+                        Channel_Data_Byte(i * 8 + C_CHNameAddress + 7) = &HFF
+                        CHStatus_Write(i, "添加", C_CHSaveTabAddress)
+                    End If
+                    ' Index 1 adds the channel to the scan list; 0, or -1 for an empty row, removes it.
+                    If Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value()) = 1 Then
+                        CHStatus_Write(i, "添加", C_CHScanAddTabAddress)
+                    Else
+                        CHStatus_Write(i, "删除", C_CHScanAddTabAddress)
+                    End If
+                Next
+
+                n_addr = 3376 - 96
+                ' Settings bytes 3280..3295 with the read's masks; offset 14 is left alone.
+                Channel_Data_Byte(n_addr) = ComboBox自动关机.SelectedIndex
+                Channel_Data_Byte(n_addr + 1) = ComboBox静噪等级.SelectedIndex
+                Channel_Data_Byte(n_addr + 2) = ComboBox声控增益.SelectedIndex
+                Channel_Data_Byte(n_addr + 3) = ComboBox超时禁发.SelectedIndex
+                Channel_Data_Byte(n_addr + 4) = ComboBox声控延时.SelectedIndex
+                Channel_Data_Byte(n_addr + 5) = ComboBox优先信道.SelectedIndex
+                Bits_Write(n_addr + 6, &H1F, ComboBox消除尾音.SelectedIndex Or ComboBoxPTTID发射.SelectedIndex << 2 Or
+                           If(CheckBox侧音.Checked, Bit4, 0))
+                Bits_Write(n_addr + 7, &HC3, If(CheckBox按键音.Checked, Bit0, 0) Or If(CheckBox省电.Checked, Bit1, 0) Or
+                           ComboBox紧急呼叫开关.SelectedIndex << 6)
+                Bits_Write(n_addr + 8, &HFF, ComboBox扫描模式.SelectedIndex Or If(CheckBox收音机自动切换.Checked, Bit2, 0) Or
+                           ComboBox键盘锁.SelectedIndex << 3 Or If(CheckBox显示信道别名.Checked, Bit4, 0) Or
+                           If(CheckBox显示PTTID.Checked, Bit5, 0) Or If(CheckBox键锁定.Checked, Bit6, 0) Or If(CheckBox扩频.Checked, Bit7, 0))
+                Bits_Write(n_addr + 9, &H8F, ComboBox背光灯.SelectedIndex Or ComboBox工作模式.SelectedIndex << 2 Or
+                           If(CheckBox启用收音机.Checked, Bit7, 0))
+                Channel_Data_Byte(n_addr + 10) = ComboBoxCall铃.SelectedIndex
+                Channel_Data_Byte(n_addr + 11) = ComboBox发射结束音.SelectedIndex
+                Channel_Data_Byte(n_addr + 12) = ComboBox紧急信道.SelectedIndex
+                Channel_Data_Byte(n_addr + 13) = ComboBox步进频率.SelectedIndex
+                Channel_Data_Byte(n_addr + 15) = ComboBox背光灯模式.SelectedIndex
+                n_addr = 3267
+                ' The five delays are stored in units of 10.
+                Channel_Data_Byte(n_addr) = CByte(ComboBox预载波时间.Text / 10)
+                Channel_Data_Byte(n_addr + 1) = CByte(ComboBox首位DTMF码延时.Text / 10)
+                Channel_Data_Byte(n_addr + 2) = CByte(ComboBox特殊码延时.Text / 10)
+                Channel_Data_Byte(n_addr + 3) = CByte(ComboBox数码间隔时间.Text / 10)
+                Channel_Data_Byte(n_addr + 4) = CByte(ComboBox数码延时时间.Text / 10)
+
+                ' Power-on texts: second line at 3104, first line at 3112.
+                Text6_Write(3200 - 6 * 16, TextBox开机显示2.Text)
+                Text6_Write(3200 - 88, TextBox开机显示1.Text)
+
+                ' PTT ID: up to 16 DTMF codes from 3152, the rest FF.
+                n_addr = 3200 - 6 * 8
+                s = UCase(TextBoxPTTID.Text)
+                For n = 0 To 15 Step 1
+                    If n < Len(s) Then
+                        Channel_Data_Byte(n + n_addr) = GetDTMFNum(Asc(Mid(s, n + 1, 1)))
+                    Else
+                        Channel_Data_Byte(n + n_addr) = &HFF
+                    End If
+                Next
+
+                Bytes_Write(40, 8, TextBox电子串号.Text)
+
+                '频段模式
+                n_addr = 3200 + 160
+                Channel_Data_Byte(n_addr) = ComboBox频段数.SelectedIndex
+                Channel_Data_Byte(n_addr + 1) = ComboBox频段号.SelectedIndex
+                ' An empty band box leaves its bytes as they are.
+                If TextBox频段1密码.Text <> "" Then IntegerToBcd(n_addr + 4, CInt(TextBox频段1密码.Text))
+                If TextBox频段2密码.Text <> "" Then IntegerToBcd(n_addr + 8, CInt(TextBox频段2密码.Text))
+                If TextBox频段频率1.Text <> "" Then BandFreqReset(C_I2C_ADD_CHDATA_BandNo1, CDbl(TextBox频段频率1.Text))
+                If TextBox频段2频率.Text <> "" Then BandFreqReset(C_I2C_ADD_CHDATA_BandNo2, CDbl(TextBox频段2频率.Text))
+
+                Range_Spread_Write()
+            Else
+                ' Only the new password at 172..174; the rest of 160..175 is sent as it stands.
+                Bytes_Write(C_ParrwordAddress, 3, TextBox确认新密码.Text)
+            End If
+        Else
+            Range_Spread_Write()
+            Boxes_Write(&HB0, TextBox待机低压, TextBox待机1级, TextBox待机2级, TextBox发射低压, TextBox发射1级, TextBox发射2级, TextBox发射最高电压)
+
+            ' Power table at 608: three 16-bit frequencies, then high, mid and low power bytes.
+            n_addr = &H260
+            Word16_Write(n_addr, CInt(TextBox低频率.Text))
+            Word16_Write(n_addr + 2, CInt(TextBox中频率.Text))
+            Word16_Write(n_addr + 4, CInt(TextBox高频率.Text))
+            Boxes_Write(n_addr + 6, TextBox低频率高功率, TextBox中频率高功率, TextBox高频率高功率, TextBox低频率中功率, TextBox中频率中功率,
+                        TextBox高频率中功率, TextBox低频率低功率, TextBox中频率低功率, TextBox高频率低功率)
+            Channel_Data_Byte(624) = CByte(TextBox晶体偏差.Text)
+
+            ' Register words from 640; only the bits the read shows change.
+            n_addr = 640
+            Reg_Write(n_addr + 12, &H7FC0, CInt(NumericUpDown_pga_gain.Value) << 6 Or CInt(NumericUpDown_pow_gain.Value) << 11)
+            Reg_Write(n_addr + 32, &HFF, NumericUpDown_40H.Value)
+            Reg_Write(n_addr + 36, &H7FFF, If(CheckBox_41H_14BIT.Checked, &H4000, 0) Or CInt(NumericUpDown_voice_gain_tx.Value) Or
+                      CInt(NumericUpDown_voice_gain_rx.Value) << 7)
+            Reg_Write(n_addr + 40, &HF00, CInt(NumericUpDown_gain_tx.Value) << 8)
+            Noise_Write(864, NumericUpDown_w_agc_target_pwr.Value, NumericUpDown_w_agc_thd.Value, CheckBoxsq_fm_modu_w.Checked,
+                        NumericUpDownpkdet_th_l_w.Value, NumericUpDownpkdet_th_h_w.Value, NumericUpDownrssi3_th_l_w.Value,
+                        NumericUpDownrssi3_th_h_w.Value, CheckBoxsq_pkdet_w.Checked, CInt(TextBox宽带噪声开启阀值.Text),
+                        CInt(TextBox宽带关闭阀值.Text), NumericUpDownnnoise2_th_l_w.Value, NumericUpDownnoise2_th_h_w.Value,
+                        NumericUpDownwnmodu_th_l_w.Value, NumericUpDownmodu_th_h_w.Value)
+            Noise_Write(864 + 80, NumericUpDown_n_agc_target_pwr.Value, NumericUpDown_n_agc_thd.Value, CheckBoxsq_fm_modu_n.Checked,
+                        NumericUpDownpkdet_th_l_n.Value, NumericUpDownpkdet_th_h_n.Value, NumericUpDownrssi3_th_l_n.Value,
+                        NumericUpDownrssi3_th_h_n.Value, CheckBoxsq_pkdet_n.Checked, CInt(TextBox窄带开启阀值.Text),
+                        CInt(TextBox窄带关闭阀值.Text), NumericUpDownnnoise2_th_l_n.Value, NumericUpDownnoise2_th_h_n.Value,
+                        NumericUpDownwnmodu_th_l_n.Value, NumericUpDownmodu_th_h_n.Value)
+
+            ' Squelch bytes hold 137 minus the shown value; the VOX off byte at 1136 is level 1
+            ' minus the shown threshold.
+            Channel_Data_Byte(1024 + 32 + 1) = 137 - CInt(TextBox调试静噪等级1级.Text)
+            Channel_Data_Byte(1024 + 32 + 9) = 137 - CInt(TextBox调试静噪等级9级.Text)
+            Channel_Data_Byte(1024 + 96) = CByte(TextBox调试VOX等级1级.Text)
+            Channel_Data_Byte(1024 + 96 + 8) = CByte(TextBox调试VOX等级9级.Text)
+            Channel_Data_Byte(1024 + 112) = CInt(TextBox调试VOX等级1级.Text) - CInt(TextBoxVOX关闭阀值.Text)
+
+            Boxes_Write(1024 + 128, TextBox宽频偏, TextBox宽CTC频偏, TextBox宽DCS频偏, TextBox宽DTMF幅度, TextBox宽1750幅度,
+                        TextBox宽4095MHZ频偏, TextBox宽4550MHZ频偏)
+            Boxes_Write(1024 + 144, TextBox窄频偏, TextBox窄CTC频偏, TextBox窄DCS频偏, TextBox窄DTMF幅度, TextBox窄1750幅度,
+                        TextBox窄4095MHZ频偏, TextBox窄4550MHZ频偏)
+            Boxes_Write(1024 + 160, NumericUpDown_正常_DEV_1_W, NumericUpDown_特1_DEV_1_W, NumericUpDown_特2_DEV_1_W,
+                        NumericUpDown_正常_DEV_2_W, NumericUpDown_特1_DEV_2_W, NumericUpDown_特2_DEV_2_W,
+                        NumericUpDown_正常_DEV_3_W, NumericUpDown_特1_DEV_3_W, NumericUpDown_特2_DEV_3_W,
+                        NumericUpDown_正常_DEV_4_W, NumericUpDown_特1_DEV_4_W, NumericUpDown_特2_DEV_4_W,
+                        NumericUpDown_正常_DEV_5_W, NumericUpDown_特1_DEV_5_W, NumericUpDown_特2_DEV_5_W)
+            Boxes_Write(1024 + 176, NumericUpDown_正常_DEV_1_N, NumericUpDown_特1_DEV_1_N, NumericUpDown_特2_DEV_1_N,
+                        NumericUpDown_正常_DEV_2_N, NumericUpDown_特1_DEV_2_N, NumericUpDown_特2_DEV_2_N,
+                        NumericUpDown_正常_DEV_3_N, NumericUpDown_特1_DEV_3_N, NumericUpDown_特2_DEV_3_N,
+                        NumericUpDown_正常_DEV_4_N, NumericUpDown_特1_DEV_4_N, NumericUpDown_特2_DEV_4_N,
+                        NumericUpDown_正常_DEV_5_N, NumericUpDown_特1_DEV_5_N, NumericUpDown_特2_DEV_5_N)
+
+            ' Squelch tables from 1280: calculate_ad puts level 1 at +1 and level 9 at +9.
+            n_addr = 1024 + 256
+            calculate_ad(n_addr + 0, NumericUpDown_SQL1_49H_OPEN.Value, NumericUpDown_SQL9_49H_OPEN.Value)
+            calculate_ad(n_addr + 16, NumericUpDown_SQL1_49H_SHUT.Value, NumericUpDown_SQL9_49H_SHUT.Value)
+            calculate_ad(n_addr + 32, NumericUpDown_SQL1_NOISE_OPEN.Value, NumericUpDown_SQL9_NOISE_OPEN.Value)
+            calculate_ad(n_addr + 48, NumericUpDown_SQL1_NOISE_SHUT.Value, NumericUpDown_SQL9_NOISE_SHUT.Value)
+            calculate_ad(n_addr + 64, NumericUpDown_SQL1_49H_OPEN_N.Value, NumericUpDown_SQL9_49H_OPEN_N.Value)
+            calculate_ad(n_addr + 80, NumericUpDown_SQL1_49H_SHUT_N.Value, NumericUpDown_SQL9_49H_SHUT_N.Value)
+            calculate_ad(n_addr + 96, NumericUpDown_SQL1_NOISE_OPEN_N.Value, NumericUpDown_SQL9_NOISE_OPEN_N.Value)
+            calculate_ad(n_addr + 112, NumericUpDown_SQL1_NOISE_SHUT_N.Value, NumericUpDown_SQL9_NOISE_SHUT_N.Value)
+
+            ' DataGridView2 rows from 1408, 6 bytes each: 16-bit frequency, then four Items indexes.
+            For n = 0 To DataGridView2.RowCount - 1 Step 1
+                Word16_Write(n_addr + 128 + n * 6, CInt(DataGridView2.Item("Column1_Freq", n).Value()))
+                Channel_Data_Byte(n_addr + 128 + n * 6 + 2) = Column1_W_RSSI.Items.IndexOf(DataGridView2.Item("Column1_W_RSSI", n).Value())
+                Channel_Data_Byte(n_addr + 128 + n * 6 + 3) = Column1_W_NOISE.Items.IndexOf(DataGridView2.Item("Column1_W_NOISE", n).Value())
+                Channel_Data_Byte(n_addr + 128 + n * 6 + 4) = Column1_N_RSSI.Items.IndexOf(DataGridView2.Item("Column1_N_RSSI", n).Value())
+                Channel_Data_Byte(n_addr + 128 + n * 6 + 5) = Column1_N_NOISE.Items.IndexOf(DataGridView2.Item("Column1_N_NOISE", n).Value())
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Frequency range (128, 132) and spread block (3236..3255). Both write branches send these.
+    ''' Bit 1 of 3254 is set when the FR shield box is clear.
+    ''' </summary>
+    Private Sub Range_Spread_Write()
+        Channel_Freq_Write(&H80, CDbl(TextBoxMaxFreqRang.Text))
+        Channel_Freq_Write(&H80 + 4, CDbl(TextBoxMinFreqRang.Text))
+        Channel_Freq_Write(3200 + 36, CDbl(TextBoxSpread_MinBrand_1.Text))
+        Channel_Freq_Write(3200 + 40, CDbl(TextBoxSpread_MaxBrand_1.Text))
+        Channel_Freq_Write(3200 + 44, CDbl(TextBoxSpread_MinBrand_2.Text))
+        Channel_Freq_Write(3200 + 48, CDbl(TextBoxSpread_MaxBrand_2.Text))
+        Bits_Write(3200 + 54, Bit0 Or Bit1, If(CheckBoxChangeSTEPEn.Checked, Bit0, 0) Or If(CheckBox_FRShield.Checked, 0, Bit1))
+        Channel_Data_Byte(3200 + 55) = ComboBoxSpread_Type_Mode.SelectedIndex
+    End Sub
+
+    ''' <summary>
+    ''' Flag bytes +12 and +13 of the 16-byte record at add, with the read's masks; the bits it
+    ''' does not show are 0, as BandFreqReset leaves them.
+    ''' </summary>
+    Private Sub CH_Flag_Write(ByVal add As Integer, ByVal busy As Integer, ByVal band As Integer, ByVal scan As Integer,
+                              ByVal power As Integer, ByVal dtmf As Integer, ByVal rev As Integer, ByVal sft As Integer)
+        Channel_Data_Byte(add + 12) = (busy And 3) Or (band And 1) << 2 Or (scan And 1) << 4 Or (power And 1) << 5 Or (dtmf And 1) << 7
+        Channel_Data_Byte(add + 13) = (sft And 3) << 3 Or (rev And 1) << 5
+    End Sub
+
+    ''' <summary>
+    ''' Sets the bits of mask in the byte at add from value and keeps the others.
+    ''' </summary>
+    Private Sub Bits_Write(ByVal add As Integer, ByVal mask As Integer, ByVal value As Integer)
+        Channel_Data_Byte(add) = (Channel_Data_Byte(add) And Not mask) Or (value And mask)
+    End Sub
+
+    ''' <summary>
+    ''' The same for a register word: high byte at slot+1, low byte at slot+2.
+    ''' </summary>
+    Private Sub Reg_Write(ByVal slot As Integer, ByVal mask As Integer, ByVal value As Integer)
+        Dim w As Integer = CInt(Channel_Data_Byte(slot + 1)) << 8 Or Channel_Data_Byte(slot + 2)
+        w = (w And Not mask) Or (value And mask)
+        Channel_Data_Byte(slot + 1) = w >> 8
+        Channel_Data_Byte(slot + 2) = w And &HFF
+    End Sub
+
+    ''' <summary>
+    ''' One of the two squelch register blocks (864 wide, 944 narrow), word slots +12 to +44.
+    ''' </summary>
+    Private Sub Noise_Write(ByVal add As Integer, ByVal agc_pwr As Integer, ByVal agc_thd As Integer, ByVal fm_modu As Boolean,
+                            ByVal pkdet_l As Integer, ByVal pkdet_h As Integer, ByVal rssi3_l As Integer, ByVal rssi3_h As Integer,
+                            ByVal sq_pkdet As Boolean, ByVal open As Integer, ByVal close As Integer, ByVal noise2_l As Integer,
+                            ByVal noise2_h As Integer, ByVal modu_l As Integer, ByVal modu_h As Integer)
+        Reg_Write(add + 12, &HFC0, agc_pwr << 6)
+        Reg_Write(add + 16, 31, agc_thd)
+        Reg_Write(add + 20, &H400, If(fm_modu, &H400, 0))
+        Reg_Write(add + 24, &H3FFF, pkdet_l Or pkdet_h << 7)
+        Reg_Write(add + 28, &H3FFF, rssi3_l Or rssi3_h << 7)
+        Reg_Write(add + 32, &H20, If(sq_pkdet, &H20, 0))
+        Reg_Write(add + 36, &HFFFF, open << 7 Or close)
+        Reg_Write(add + 40, &H3FFF, noise2_l Or noise2_h << 7)
+        Reg_Write(add + 44, &H3FFF, modu_l Or modu_h << 7)
+    End Sub
+
+    ''' <summary>
+    ''' A 16-bit value, high byte first.
+    ''' </summary>
+    Private Sub Word16_Write(ByVal add As Integer, ByVal value As Integer)
+        Channel_Data_Byte(add) = value >> 8
+        Channel_Data_Byte(add + 1) = value And &HFF
+    End Sub
+
+    ''' <summary>
+    ''' One byte per control from add: a NumericUpDown gives its Value, any other its Text.
+    ''' </summary>
+    Private Sub Boxes_Write(ByVal add As Integer, ByVal ParamArray boxes() As Control)
+        For n As Integer = 0 To UBound(boxes)
+            If TypeOf boxes(n) Is NumericUpDown Then
+                Channel_Data_Byte(add + n) = CType(boxes(n), NumericUpDown).Value
+            Else
+                Channel_Data_Byte(add + n) = CByte(boxes(n).Text)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Six characters as ASCII_TAB indexes, padded with the space (43). A character not in the
+    ''' table gives 255, which the read skips.
+    ''' </summary>
+    Private Sub Text6_Write(ByVal add As Integer, ByVal s As String)
+        For n As Integer = 0 To 5
+            If n < Len(s) Then
+                Channel_Data_Byte(add + n) = GetASCIIIndex(Mid(s, n + 1, 1))
+            Else
+                Channel_Data_Byte(add + n) = UBound(ASCII_TAB)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' count bytes of s in Encoding.Default, padded with FF as Get_Parrword does.
+    ''' </summary>
+    Private Sub Bytes_Write(ByVal add As Integer, ByVal count As Integer, ByVal s As String)
+        Dim b() As Byte = System.Text.Encoding.Default.GetBytes(s)
+        For n As Integer = 0 To count - 1
+            If n > UBound(b) Then
+                Channel_Data_Byte(add + n) = &HFF
+            Else
+                Channel_Data_Byte(add + n) = b(n)
+            End If
+        Next
     End Sub
 
 

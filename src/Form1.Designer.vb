@@ -1767,6 +1767,7 @@ Partial Class Form1
         Me.Label76.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label76, "Label76")
         Me.NumericUpDown_pga_gain.Location = New System.Drawing.Point(791, 76)
+        Me.NumericUpDown_pga_gain.Maximum = New Decimal(New Integer() {31, 0, 0, 0})
         Me.NumericUpDown_pga_gain.Name = "NumericUpDown_pga_gain"
         Me.NumericUpDown_pga_gain.Size = New System.Drawing.Size(110, 21)
         Me.Label77.AutoSize = True
@@ -1775,6 +1776,7 @@ Partial Class Form1
         Me.Label77.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label77, "Label77")
         Me.NumericUpDown_pow_gain.Location = New System.Drawing.Point(107, 104)
+        Me.NumericUpDown_pow_gain.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
         Me.NumericUpDown_pow_gain.Name = "NumericUpDown_pow_gain"
         Me.NumericUpDown_pow_gain.Size = New System.Drawing.Size(110, 21)
         Me.Label74.AutoSize = True
@@ -1783,6 +1785,7 @@ Partial Class Form1
         Me.Label74.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label74, "Label74")
         Me.NumericUpDown_gain_tx.Location = New System.Drawing.Point(335, 104)
+        Me.NumericUpDown_gain_tx.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
         Me.NumericUpDown_gain_tx.Name = "NumericUpDown_gain_tx"
         Me.NumericUpDown_gain_tx.Size = New System.Drawing.Size(110, 21)
         Me.Label75.AutoSize = True
@@ -1791,6 +1794,7 @@ Partial Class Form1
         Me.Label75.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label75, "Label75")
         Me.NumericUpDown_voice_gain_tx.Location = New System.Drawing.Point(563, 104)
+        Me.NumericUpDown_voice_gain_tx.Maximum = New Decimal(New Integer() {127, 0, 0, 0})
         Me.NumericUpDown_voice_gain_tx.Name = "NumericUpDown_voice_gain_tx"
         Me.NumericUpDown_voice_gain_tx.Size = New System.Drawing.Size(110, 21)
         Me.Label79.AutoSize = True
@@ -1799,6 +1803,7 @@ Partial Class Form1
         Me.Label79.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label79, "Label79")
         Me.NumericUpDown_voice_gain_rx.Location = New System.Drawing.Point(791, 104)
+        Me.NumericUpDown_voice_gain_rx.Maximum = New Decimal(New Integer() {127, 0, 0, 0})
         Me.NumericUpDown_voice_gain_rx.Name = "NumericUpDown_voice_gain_rx"
         Me.NumericUpDown_voice_gain_rx.Size = New System.Drawing.Size(110, 21)
         Me.Label78.AutoSize = True
@@ -1807,6 +1812,7 @@ Partial Class Form1
         Me.Label78.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label78, "Label78")
         Me.NumericUpDown_40H.Location = New System.Drawing.Point(107, 132)
+        Me.NumericUpDown_40H.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         Me.NumericUpDown_40H.Name = "NumericUpDown_40H"
         Me.NumericUpDown_40H.Size = New System.Drawing.Size(110, 21)
         Me.CheckBox_41H_14BIT.AutoSize = True
@@ -2373,6 +2379,7 @@ Partial Class Form1
         Me.Label93.Size = New System.Drawing.Size(100, 15)
         resources.ApplyResources(Me.Label93, "Label93")
         Me.NumericUpDown_w_agc_target_pwr.Location = New System.Drawing.Point(108, 468)
+        Me.NumericUpDown_w_agc_target_pwr.Maximum = New Decimal(New Integer() {63, 0, 0, 0})
         Me.NumericUpDown_w_agc_target_pwr.Name = "NumericUpDown_w_agc_target_pwr"
         Me.NumericUpDown_w_agc_target_pwr.Size = New System.Drawing.Size(60, 21)
         Me.Label94.AutoSize = True
@@ -2381,6 +2388,7 @@ Partial Class Form1
         Me.Label94.Size = New System.Drawing.Size(100, 15)
         resources.ApplyResources(Me.Label94, "Label94")
         Me.NumericUpDown_w_agc_thd.Location = New System.Drawing.Point(338, 468)
+        Me.NumericUpDown_w_agc_thd.Maximum = New Decimal(New Integer() {31, 0, 0, 0})
         Me.NumericUpDown_w_agc_thd.Name = "NumericUpDown_w_agc_thd"
         Me.NumericUpDown_w_agc_thd.Size = New System.Drawing.Size(60, 21)
         Me.Label96.AutoSize = True
@@ -2389,6 +2397,7 @@ Partial Class Form1
         Me.Label96.Size = New System.Drawing.Size(100, 15)
         resources.ApplyResources(Me.Label96, "Label96")
         Me.NumericUpDown_n_agc_target_pwr.Location = New System.Drawing.Point(108, 495)
+        Me.NumericUpDown_n_agc_target_pwr.Maximum = New Decimal(New Integer() {63, 0, 0, 0})
         Me.NumericUpDown_n_agc_target_pwr.Name = "NumericUpDown_n_agc_target_pwr"
         Me.NumericUpDown_n_agc_target_pwr.Size = New System.Drawing.Size(60, 21)
         Me.Label95.AutoSize = True
@@ -2397,6 +2406,7 @@ Partial Class Form1
         Me.Label95.Size = New System.Drawing.Size(100, 15)
         resources.ApplyResources(Me.Label95, "Label95")
         Me.NumericUpDown_n_agc_thd.Location = New System.Drawing.Point(338, 495)
+        Me.NumericUpDown_n_agc_thd.Maximum = New Decimal(New Integer() {31, 0, 0, 0})
         Me.NumericUpDown_n_agc_thd.Name = "NumericUpDown_n_agc_thd"
         Me.NumericUpDown_n_agc_thd.Size = New System.Drawing.Size(60, 21)
         Me.CheckBox_Write_Range.AutoSize = True

@@ -5,7 +5,7 @@ Imports System.IO.Ports
 Public Class MonoSerialPort
     Inherits SerialPort
 
-    Private WithEvents Poll As New System.Windows.Forms.Timer With {.Interval = 10, .Enabled = True}
+    Private WithEvents Poll As New System.Windows.Forms.Timer With {.Interval = 10}
     Private Busy As Boolean
 
     ' Raised on the UI thread, every tick while bytes wait. e is Nothing: its constructor is internal.
@@ -21,19 +21,26 @@ Public Class MonoSerialPort
         container.Add(Me)
     End Sub
 
+    ' The timer runs while the port is open.
+    Public Shadows Sub Open()
+        MyBase.Open()
+        Poll.Start()
+    End Sub
+
     Private Sub Poll_Tick(sender As Object, e As EventArgs) Handles Poll.Tick
+        If Not IsOpen Then Poll.Stop() : Return
         ' The handler can reach Application.DoEvents (RSR232_Exit) or a MsgBox; no tick re-enters it.
-        If Busy OrElse Not IsOpen OrElse BytesToRead = 0 Then Return
+        If Busy Then Return
         Busy = True
         Try
-            RaiseEvent DataReceived(Me, Nothing)
+            ' Raised again while the handler takes bytes, so a reply read in parts goes on at once.
+            Dim left = -1
+            Do While IsOpen AndAlso BytesToRead > 0 AndAlso BytesToRead <> left
+                left = BytesToRead
+                RaiseEvent DataReceived(Me, Nothing)
+            Loop
         Finally
             Busy = False
         End Try
-    End Sub
-
-    Protected Overrides Sub Dispose(disposing As Boolean)
-        If disposing Then Poll.Dispose()
-        MyBase.Dispose(disposing)
     End Sub
 End Class

@@ -1,0 +1,78 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one thread with a message loop, as the program itself does: My.Forms
+''' default instances belong to the thread that made them, so every test reaches Form1 through here.
+''' </summary>
+Public Module UI
+    Private host As Form
+
+    Private Sub Start()
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                host = New Form()
+                                host.CreateControl()
+                                Dim h = host.Handle
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+        Run(Sub() SMP328U04.My.MyProject.Forms.Form1.Show())
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and waits for it.</summary>
+    Public Sub Run(ByVal a As Action)
+        If host Is Nothing Then Start()
+        host.Invoke(a)
+    End Sub
+
+    ''' <summary>Runs the function on the UI thread and returns its result.</summary>
+    Public Function Ask(Of T)(ByVal f As Func(Of T)) As T
+        If host Is Nothing Then Start()
+        Return DirectCast(host.Invoke(f), T)
+    End Function
+
+    ''' <summary>Posts the action to the UI thread without waiting, for what opens a modal dialog.</summary>
+    Public Sub Post(ByVal a As Action)
+        If host Is Nothing Then Start()
+        host.BeginInvoke(a)
+    End Sub
+
+    ''' <summary>The program's main form, on the UI thread.</summary>
+    Public ReadOnly Property Main As SMP328U04.Form1
+        Get
+            Return Ask(Function() SMP328U04.My.MyProject.Forms.Form1)
+        End Get
+    End Property
+
+    ''' <summary>Waits until the condition holds on the UI thread, closing message boxes when asked.</summary>
+    Public Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal seconds As Integer = 30) As Boolean
+        Dim limit = DateTime.Now.AddSeconds(seconds)
+        While DateTime.Now < limit
+            If Ask(cond) Then Return True
+            Thread.Sleep(100)
+        End While
+        Return False
+    End Function
+
+    ''' <summary>Waits for a message box, closes it and returns its caption (Nothing if none came).</summary>
+    Public Function CloseMessageBox(Optional ByVal seconds As Integer = 15) As String
+        Dim text As String = Nothing
+        WaitFor(Function()
+                    For Each f As Form In Application.OpenForms
+                        If f.GetType.Name.Contains("MessageBox") Then
+                            text = f.Text
+                            f.Close()
+                            Return True
+                        End If
+                    Next
+                    Return False
+                End Function, seconds)
+        Return text
+    End Function
+End Module
