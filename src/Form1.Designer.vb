@@ -1835,23 +1835,23 @@ Partial Class Form1
         Me.CheckBox整机快捷键.Name = "CheckBox整机快捷键"
         Me.CheckBox整机快捷键.Size = New System.Drawing.Size(205, 20)
         resources.ApplyResources(Me.CheckBox整机快捷键, "CheckBox整机快捷键")
-        Me.Button2.Location = New System.Drawing.Point(10, 164)
+        Me.Button2.Location = New System.Drawing.Point(240, 158)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(120, 25)
         resources.ApplyResources(Me.Button2, "Button2")
-        Me.Button3.Location = New System.Drawing.Point(140, 164)
+        Me.Button3.Location = New System.Drawing.Point(370, 158)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(120, 25)
         resources.ApplyResources(Me.Button3, "Button3")
-        Me.Button4.Location = New System.Drawing.Point(270, 164)
+        Me.Button4.Location = New System.Drawing.Point(500, 158)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(120, 25)
         resources.ApplyResources(Me.Button4, "Button4")
-        Me.Button读密码.Location = New System.Drawing.Point(400, 164)
+        Me.Button读密码.Location = New System.Drawing.Point(630, 158)
         Me.Button读密码.Name = "Button读密码"
         Me.Button读密码.Size = New System.Drawing.Size(120, 25)
         resources.ApplyResources(Me.Button读密码, "Button读密码")
-        Me.Button密码修改.Location = New System.Drawing.Point(530, 164)
+        Me.Button密码修改.Location = New System.Drawing.Point(760, 158)
         Me.Button密码修改.Name = "Button密码修改"
         Me.Button密码修改.Size = New System.Drawing.Size(120, 25)
         resources.ApplyResources(Me.Button密码修改, "Button密码修改")
@@ -1990,46 +1990,46 @@ Partial Class Form1
         Me.Label70.AutoSize = True
         Me.Label70.Location = New System.Drawing.Point(6, 9)
         Me.Label70.Name = "Label70"
-        Me.Label70.Size = New System.Drawing.Size(100, 15)
+        Me.Label70.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label70, "Label70")
-        Me.TextBox宽带噪声开启阀值.Location = New System.Drawing.Point(108, 6)
+        Me.TextBox宽带噪声开启阀值.Location = New System.Drawing.Point(103, 6)
         Me.TextBox宽带噪声开启阀值.Name = "TextBox宽带噪声开启阀值"
-        Me.TextBox宽带噪声开启阀值.Size = New System.Drawing.Size(60, 21)
+        Me.TextBox宽带噪声开启阀值.Size = New System.Drawing.Size(45, 21)
         Me.Label68.AutoSize = True
-        Me.Label68.Location = New System.Drawing.Point(192, 9)
+        Me.Label68.Location = New System.Drawing.Point(190, 9)
         Me.Label68.Name = "Label68"
-        Me.Label68.Size = New System.Drawing.Size(100, 15)
+        Me.Label68.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label68, "Label68")
-        Me.TextBox宽带关闭阀值.Location = New System.Drawing.Point(294, 6)
+        Me.TextBox宽带关闭阀值.Location = New System.Drawing.Point(287, 6)
         Me.TextBox宽带关闭阀值.Name = "TextBox宽带关闭阀值"
-        Me.TextBox宽带关闭阀值.Size = New System.Drawing.Size(60, 21)
+        Me.TextBox宽带关闭阀值.Size = New System.Drawing.Size(45, 21)
         Me.Label69.AutoSize = True
-        Me.Label69.Location = New System.Drawing.Point(378, 9)
+        Me.Label69.Location = New System.Drawing.Point(374, 9)
         Me.Label69.Name = "Label69"
-        Me.Label69.Size = New System.Drawing.Size(100, 15)
+        Me.Label69.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label69, "Label69")
-        Me.TextBox窄带开启阀值.Location = New System.Drawing.Point(480, 6)
+        Me.TextBox窄带开启阀值.Location = New System.Drawing.Point(471, 6)
         Me.TextBox窄带开启阀值.Name = "TextBox窄带开启阀值"
-        Me.TextBox窄带开启阀值.Size = New System.Drawing.Size(60, 21)
+        Me.TextBox窄带开启阀值.Size = New System.Drawing.Size(45, 21)
         Me.Label71.AutoSize = True
-        Me.Label71.Location = New System.Drawing.Point(564, 9)
+        Me.Label71.Location = New System.Drawing.Point(558, 9)
         Me.Label71.Name = "Label71"
-        Me.Label71.Size = New System.Drawing.Size(100, 15)
+        Me.Label71.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label71, "Label71")
-        Me.TextBox窄带关闭阀值.Location = New System.Drawing.Point(666, 6)
+        Me.TextBox窄带关闭阀值.Location = New System.Drawing.Point(655, 6)
         Me.TextBox窄带关闭阀值.Name = "TextBox窄带关闭阀值"
-        Me.TextBox窄带关闭阀值.Size = New System.Drawing.Size(60, 21)
+        Me.TextBox窄带关闭阀值.Size = New System.Drawing.Size(45, 21)
         Me.Label调试静噪等级.AutoSize = True
-        Me.Label调试静噪等级.Location = New System.Drawing.Point(750, 9)
+        Me.Label调试静噪等级.Location = New System.Drawing.Point(742, 9)
         Me.Label调试静噪等级.Name = "Label调试静噪等级"
-        Me.Label调试静噪等级.Size = New System.Drawing.Size(100, 15)
+        Me.Label调试静噪等级.Size = New System.Drawing.Size(95, 15)
         resources.ApplyResources(Me.Label调试静噪等级, "Label调试静噪等级")
-        Me.TextBox调试静噪等级1级.Location = New System.Drawing.Point(852, 6)
+        Me.TextBox调试静噪等级1级.Location = New System.Drawing.Point(839, 6)
         Me.TextBox调试静噪等级1级.Name = "TextBox调试静噪等级1级"
-        Me.TextBox调试静噪等级1级.Size = New System.Drawing.Size(60, 21)
-        Me.TextBox调试静噪等级9级.Location = New System.Drawing.Point(916, 6)
+        Me.TextBox调试静噪等级1级.Size = New System.Drawing.Size(45, 21)
+        Me.TextBox调试静噪等级9级.Location = New System.Drawing.Point(889, 6)
         Me.TextBox调试静噪等级9级.Name = "TextBox调试静噪等级9级"
-        Me.TextBox调试静噪等级9级.Size = New System.Drawing.Size(50, 21)
+        Me.TextBox调试静噪等级9级.Size = New System.Drawing.Size(45, 21)
         Me.GroupBox8.Controls.Add(Me.Label85)
         Me.GroupBox8.Controls.Add(Me.NumericUpDownmodu_th_h_n)
         Me.GroupBox8.Controls.Add(Me.NumericUpDownwnmodu_th_l_n)

@@ -64,7 +64,7 @@ Public Module UI
     Public Function CloseMessageBox(Optional ByVal seconds As Integer = 15) As String
         Dim text As String = Nothing
         WaitFor(Function()
-                    For Each f As Form In Application.OpenForms
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If f.GetType.Name.Contains("MessageBox") Then
                             text = f.Text
                             f.Close()
