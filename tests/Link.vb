@@ -22,10 +22,12 @@ Public Module Link
         Assert.True(File.Exists(Tty))
     End Sub
 
-    ''' <summary>A blank memory image whose stored password is erased (FF FF FF).</summary>
+    ''' <summary>A blank memory image with an erased password (FF FF FF) and the 136–174 MHz range and spread limits.</summary>
     Public Function Blank() As Byte()
         Dim b(10768) As Byte
         b(172) = &HFF : b(173) = &HFF : b(174) = &HFF
+        Freq(b, 128, 174) : Freq(b, 132, 136)
+        Freq(b, 3236, 136) : Freq(b, 3240, 174) : Freq(b, 3244, 144) : Freq(b, 3248, 147)
         Return b
     End Function
 

@@ -84,7 +84,6 @@ Public Class RadioTests
     <Fact>
     Public Sub DebugReadFillsTheCalibrationFields()
         Dim b = Blank()
-        Freq(b, 128, 174) : Freq(b, 132, 136)
         b(176) = 70 : b(608) = 1 : b(609) = &H90
         b(640 + 13) = &H2A : b(640 + 14) = &H40
         b(1057) = 37 : b(1280 + 1) = 12
