@@ -12,14 +12,18 @@ Public Module Link
 
     Private Sub Start()
         Dim stubs = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(Link).Assembly.CodeBase).LocalPath), "..", "..", "..", "..", "stubs"))
-        link = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(stubs, "radio-link.sh") & """ " & Tty & " " & Image) With {.UseShellExecute = False})
-        ' SIGTERM lets the script take its socat down too.
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Process.Start("kill", link.Id.ToString).WaitForExit()
+        ' Its output goes nowhere, so a link left running cannot hold the test run's output open.
+        link = Process.Start("bash", "-c ""exec bash '" & Path.Combine(stubs, "radio-link.sh") & "' " & Tty & " " & Image & " >/dev/null 2>&1""")
         Dim limit = DateTime.Now.AddSeconds(120)
         While Not File.Exists(Tty) And DateTime.Now < limit
             Threading.Thread.Sleep(100)
         End While
         Assert.True(File.Exists(Tty))
+    End Sub
+
+    ''' <summary>Stops the link with SIGTERM, which lets the script take its socat down too.</summary>
+    Public Sub StopLink()
+        If link IsNot Nothing Then Process.Start("kill", link.Id.ToString).WaitForExit()
     End Sub
 
     ''' <summary>A blank memory image with an erased password (FF FF FF) and the 136–174 MHz range and spread limits.</summary>

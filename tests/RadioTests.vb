@@ -1,6 +1,7 @@
 Imports SMP328U04
 
 ''' <summary>Issue 3: reading from the stand-in radio through the read prompt.</summary>
+<Collection("Program")>
 Public Class RadioTests
 
     ''' <summary>Two channels with tones and names, the VFO, a few settings and the power-on texts.</summary>

@@ -2,6 +2,20 @@ Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>All test classes share the program and the radio link; the link stops after the last test.</summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramCollection.Shutdown)
+
+    Public Class Shutdown
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            StopLink()
+        End Sub
+    End Class
+End Class
+
 ''' <summary>
 ''' Runs the program's forms on one thread with a message loop, as the program itself does: My.Forms
 ''' default instances belong to the thread that made them, so every test reaches Form1 through here.

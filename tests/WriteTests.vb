@@ -1,6 +1,7 @@
 Imports SMP328U04
 
 ''' <summary>Issue 4: writing the form into the stand-in radio through the write prompt.</summary>
+<Collection("Program")>
 Public Class WriteTests
 
     ''' <summary>Factory channels, then channel 1 with a CTCSS and a DCS tone and a name, channel 2 empty.</summary>
