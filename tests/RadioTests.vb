@@ -71,6 +71,18 @@ Public Class RadioTests
     End Sub
 
     <Fact>
+    Public Sub APortThatCannotOpenGivesTheButtonBack()
+        Radio(Blank())
+        Run(Sub() Main.SerialPort1.PortName = Tty & "-missing")
+        Post(Sub() Main.读频RToolStripMenuItem.PerformClick())
+        Assert.True(WaitFor(Function() ReadPrompt().Visible))
+        Post(Sub() ReadPrompt().Button1.PerformClick())
+        Assert.Equal("TC-3674", CloseMessageBox())
+        Assert.True(WaitFor(Function() ReadPrompt().Button1.Enabled And F_COM_TrueOrFlase))
+        Run(Sub() ReadPrompt().Close())
+    End Sub
+
+    <Fact>
     Public Sub PasswordReadShowsTheStoredPassword()
         Dim b = Blank()
         b(172) = AscW("7") : b(173) = AscW("0") : b(174) = AscW("8")

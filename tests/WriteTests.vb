@@ -26,6 +26,16 @@ Public Class WriteTests
     End Function
 
     <Fact>
+    Public Sub ToneCodesGoBothWays()
+        Dim f = Main
+        For Each t In {"88.5", "D023N", "D754I", "OFF"}
+            Run(Sub() f.CTCSS_DCS_Freq_Write(3384, t))
+            Assert.Equal(t, Ask(Function() CStr(f.CTCSS_DCS_Freq(3384, "OFF"))))
+        Next
+        Assert.Equal(&HFF, Channel_Data_Byte(3384))
+    End Sub
+
+    <Fact>
     Public Sub WriteStoresTheFormAtItsAddresses()
         Dim b = Blank()
         b(3296) = &HFF
@@ -73,6 +83,22 @@ Public Class WriteTests
         Assert.Null(Transfer(AddressOf WritePrompt, False))
         Run(Sub() Main.CheckBox写频快捷键Alt.Checked = False)
         Assert.Equal("11-18-16-0E-2B-2B", Bytes(Memory(), 6592, 6))
+    End Sub
+
+    <Fact>
+    Public Sub F8WritesTheSpreadLimitsTooWithoutAClick()
+        Radio(Blank())
+        FillForm()
+        Run(Sub()
+                Main.CheckBox整机快捷键.Checked = True
+                Main.TextBoxSpread_MinBrand_1.Text = "140.00000"
+            End Sub)
+        Post(Sub() Main.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New KeyEventArgs(Keys.F8)}))
+        Assert.Null(Transfer(AddressOf WritePrompt, False))
+        Run(Sub() Main.CheckBox整机快捷键.Checked = False)
+        Dim e = Blank()
+        Freq(e, 0, 140)
+        Assert.Equal(Bytes(e, 0, 4), Bytes(Memory(), 3236, 4))
     End Sub
 
     <Fact>
