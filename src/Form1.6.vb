@@ -580,6 +580,7 @@ Partial Public Class Form1
         Dim n_addr As Integer
         Dim n As Integer
         Dim i As Integer
+        Dim scan As Integer
         Dim rx As Double
         Dim tx As Double
         Dim s As String
@@ -599,6 +600,7 @@ Partial Public Class Form1
                 ' and scan-add bits cleared. Val gives 0 for an empty transmit cell, read back as "".
                 For i = 0 To CHSUM - 1 Step 1
                     n_addr = i * 16 + C_CHAddress
+                    scan = Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value())
                     If "" = DataGridView1.Item("Column接收频率", i).Value() Then
                         For n = 0 To 15 Step 1
                             Channel_Data_Byte(n_addr + n) = &HFF
@@ -616,7 +618,7 @@ Partial Public Class Form1
                         CTCSS_DCS_Freq_Write(n_addr + 10, DataGridView1.Item("Column亚音频编码", i).Value())
                         CH_Flag_Write(n_addr, Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", i).Value()),
                                       Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", i).Value()),
-                                      Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value()),
+                                      scan,
                                       Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", i).Value()),
                                       ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", i).Value()),
                                       Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", i).Value()), Get_SFT_Flag(rx, tx))
@@ -629,7 +631,7 @@ Partial Public Class Form1
                         CHStatus_Write(i, "添加", C_CHSaveTabAddress)
                     End If
                     ' Index 1 adds the channel to the scan list; 0, or -1 for an empty row, removes it.
-                    If Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value()) = 1 Then
+                    If scan = 1 Then
                         CHStatus_Write(i, "添加", C_CHScanAddTabAddress)
                     Else
                         CHStatus_Write(i, "删除", C_CHScanAddTabAddress)
@@ -811,9 +813,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Reg_Write(ByVal slot As Integer, ByVal mask As Integer, ByVal value As Integer)
         Dim w As Integer = CInt(Channel_Data_Byte(slot + 1)) << 8 Or Channel_Data_Byte(slot + 2)
-        w = (w And Not mask) Or (value And mask)
-        Channel_Data_Byte(slot + 1) = w >> 8
-        Channel_Data_Byte(slot + 2) = w And &HFF
+        Word16_Write(slot + 1, (w And Not mask) Or (value And mask))
     End Sub
 
     ''' <summary>

@@ -68,6 +68,11 @@ Public Module Link
         Post(Sub() c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty}))
     End Sub
 
+    ''' <summary>Presses a key on Form1 as the user would (KeyPreview sends it to Form1_KeyDown).</summary>
+    Public Sub PressKey(ByVal key As Keys)
+        Post(Sub() Main.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, New Object() {New KeyEventArgs(key)}))
+    End Sub
+
     ''' <summary>
     ''' Waits for the prompt that the user's action opened, presses its button unless the prompt starts by
     ''' itself, and returns once the prompt has closed; a message box on the way is closed and returned.
@@ -77,9 +82,7 @@ Public Module Link
         If click Then Post(Sub() DirectCast(prompt().Controls.Find("Button1", True)(0), Button).PerformClick())
         Dim box As String = Nothing
         Assert.True(WaitFor(Function()
-                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                    If f.GetType.Name.Contains("MessageBox") Then box = f.Text : f.Close()
-                                Next
+                                box = If(TakeMessageBox(), box)
                                 Return Not prompt().Visible
                             End Function, 90))
         Return box

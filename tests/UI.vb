@@ -64,7 +64,7 @@ Public Module UI
         End Get
     End Property
 
-    ''' <summary>Waits until the condition holds on the UI thread, closing message boxes when asked.</summary>
+    ''' <summary>Waits until the condition holds on the UI thread.</summary>
     Public Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal seconds As Integer = 30) As Boolean
         Dim limit = DateTime.Now.AddSeconds(seconds)
         While DateTime.Now < limit
@@ -74,18 +74,21 @@ Public Module UI
         Return False
     End Function
 
+    ''' <summary>On the UI thread: closes any open message box and returns its caption (Nothing if none).</summary>
+    Public Function TakeMessageBox() As String
+        Dim text As String = Nothing
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType.Name.Contains("MessageBox") Then text = f.Text : f.Close()
+        Next
+        Return text
+    End Function
+
     ''' <summary>Waits for a message box, closes it and returns its caption (Nothing if none came).</summary>
     Public Function CloseMessageBox(Optional ByVal seconds As Integer = 15) As String
         Dim text As String = Nothing
         WaitFor(Function()
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        If f.GetType.Name.Contains("MessageBox") Then
-                            text = f.Text
-                            f.Close()
-                            Return True
-                        End If
-                    Next
-                    Return False
+                    text = TakeMessageBox()
+                    Return text IsNot Nothing
                 End Function, seconds)
         Return text
     End Function

@@ -79,7 +79,7 @@ Public Class WriteTests
         Radio(Blank())
         FillForm()
         Run(Sub() Main.CheckBox写频快捷键Alt.Checked = True)
-        Post(Sub() Main.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New KeyEventArgs(Keys.ControlKey)}))
+        PressKey(Keys.ControlKey)
         Assert.Null(Transfer(AddressOf WritePrompt, False))
         Run(Sub() Main.CheckBox写频快捷键Alt.Checked = False)
         Assert.Equal("11-18-16-0E-2B-2B", Bytes(Memory(), 6592, 6))
@@ -93,7 +93,7 @@ Public Class WriteTests
                 Main.CheckBox整机快捷键.Checked = True
                 Main.TextBoxSpread_MinBrand_1.Text = "140.00000"
             End Sub)
-        Post(Sub() Main.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New KeyEventArgs(Keys.F8)}))
+        PressKey(Keys.F8)
         Assert.Null(Transfer(AddressOf WritePrompt, False))
         Run(Sub() Main.CheckBox整机快捷键.Checked = False)
         Dim e = Blank()
