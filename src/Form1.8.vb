@@ -209,7 +209,7 @@ Partial Public Class Form1
     ''' Lets through upper-case D, N and I, digits, "." and backspace (Chr(8)). Every other key is
     ''' swallowed.
     ''' </summary>
-    Private Sub ComboBox亚音频编码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频解码.KeyPress
+    Private Sub ComboBox亚音频编码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频编码.KeyPress
         If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Or Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = Chr(8) Then
             e.Handled = False
         Else
@@ -264,10 +264,9 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' The Handles clause attaches this to the Validating event of ComboBox亚音频解码. It applies the
-    ''' same rules to the text of ComboBox亚音频编码.
+    ''' The same rules as ComboBox亚音频解码_Validating, for the text of ComboBox亚音频编码.
     ''' </summary>
-    Private Sub ComboBox亚音频编码_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频解码.Validating
+    Private Sub ComboBox亚音频编码_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频编码.Validating
         Dim StrData As String
         Dim tempurature As Double
         StrData = Me.ComboBox亚音频编码.Text
@@ -308,14 +307,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' Band frequency and password boxes accept only digits and backspace.
     ''' </summary>
-    Private Sub TextBox频段频率1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox频段频率1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段频率1.KeyPress
         If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
             e.Handled = False
         Else
             e.Handled = True
         End If
     End Sub
-    Private Sub TextBox频段2频率_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox频段2频率_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段2频率.KeyPress
         If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
             e.Handled = False
         Else
@@ -329,7 +328,7 @@ Partial Public Class Form1
             e.Handled = True
         End If
     End Sub
-    Private Sub TextBox频段2密码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox频段2密码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段2密码.KeyPress
         If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
             e.Handled = False
         Else
@@ -341,12 +340,12 @@ Partial Public Class Form1
     ''' Anything other than exactly three digits reverts to the default. The Integer is converted to
     ''' its text form on assignment.
     ''' </summary>
-    Private Sub TextBox频段频率1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox频段频率1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox频段频率1.LostFocus
         If TextBox频段频率1.Text.Length <> 3 Then
             TextBox频段频率1.Text = 246
         End If
     End Sub
-    Private Sub TextBox频段2频率_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox频段2频率_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox频段2频率.LostFocus
         If TextBox频段2频率.Text.Length <> 3 Then
             TextBox频段2频率.Text = 244
         End If
@@ -359,7 +358,7 @@ Partial Public Class Form1
             TextBox频段1密码.Text = 771081
         End If
     End Sub
-    Private Sub TextBox频段2密码_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox频段2密码_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox频段2密码.LostFocus
         If TextBox频段2密码.Text.Length <> 6 Then
             TextBox频段2密码.Text = 771082
         End If
@@ -394,7 +393,7 @@ Partial Public Class Form1
     ''' Index 0, 1 or 2 means 1, 2 or 3 bands. The band number list is rebuilt as 0 up to count - 1,
     ''' and the last entry is selected.
     ''' </summary>
-    Private Sub ComboBox频段数_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox频段数_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox频段数.SelectedIndexChanged
         Dim tabIndex As Integer
         tabIndex = Me.ComboBox频段数.SelectedIndex
         Select Case tabIndex
@@ -431,7 +430,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The band number can stay above 0 only when type mode is 0 and work mode is 1.
     ''' </summary>
-    Private Sub ComboBox频段号_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox频段号_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox频段号.SelectedIndexChanged
         If ComboBoxSpread_Type_Mode.SelectedIndex = 0 Then
             If Me.ComboBox工作模式.SelectedIndex = 1 Then
 
