@@ -1,14 +1,8 @@
 Imports System.ComponentModel
-Imports System.Reflection
 
 ''' <summary>Issue 7: the settings boxes' own key and leave rules, as the user types into them.</summary>
 <Collection("Program")>
 Public Class InputTests
-
-    ''' <summary>Raises the control's event through its On… method, as Windows Forms does.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
 
     ''' <summary>Types the keys into the box (a key is added unless a KeyPress handler swallows it), then leaves it.</summary>
     Private Shared Sub TypeAndLeave(ByVal c As Control, ByVal keys As String)

@@ -63,14 +63,19 @@ Public Module Link
         Return SMP328U04.My.MyProject.Forms.写频提示框
     End Function
 
+    ''' <summary>On the UI thread: raises the control's event through its On… method, as Windows Forms does.</summary>
+    Public Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+    End Sub
+
     ''' <summary>Clicks a control as the user would, also one on a factory tab that Form1_Load detaches.</summary>
     Public Sub Press(ByVal c As Object)
-        Post(Sub() c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty}))
+        Post(Sub() Raise(c, "OnClick", EventArgs.Empty))
     End Sub
 
     ''' <summary>Presses a key on Form1 as the user would (KeyPreview sends it to Form1_KeyDown).</summary>
     Public Sub PressKey(ByVal key As Keys)
-        Post(Sub() Main.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, New Object() {New KeyEventArgs(key)}))
+        Post(Sub() Raise(Main, "OnKeyDown", New KeyEventArgs(key)))
     End Sub
 
     ''' <summary>
