@@ -351,6 +351,7 @@ Partial Public Class Form1
             tbe = New DataGridViewTextBoxEditingControl
             tbe = e.Control
             tbe = e.Control
+            RemoveHandler tbe.KeyPress, AddressOf Cells_KeyPress
             AddHandler tbe.KeyPress, AddressOf Cells_KeyPress
         ElseIf (DataGridView1.CurrentCell.ColumnIndex = 2) Or (DataGridView1.CurrentCell.ColumnIndex = 3) Then
             EditCellComboBox = New DataGridViewComboBoxEditingControl
@@ -360,6 +361,7 @@ Partial Public Class Form1
             EditCellComboBox.DropDownStyle = ComboBoxStyle.DropDown
             EditCellComboBox.MaxLength = 5
             EditCellComboBox.AutoCompleteCustomSource.Clear()
+            RemoveHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
             AddHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
         ElseIf (DataGridView1.CurrentCell.ColumnIndex = CHNameColumnIndex) Then
             tbe1 = New DataGridViewTextBoxEditingControl
@@ -369,6 +371,7 @@ Partial Public Class Form1
             ' The flag is reset on every edit start, so the invalid-character message appears at
             ' most once per edit of a name.
             F_KeyPress = False
+            RemoveHandler tbe1.KeyPress, AddressOf Cells_KeyPress
             AddHandler tbe1.KeyPress, AddressOf Cells_KeyPress
         End If
     End Sub
@@ -460,14 +463,14 @@ Partial Public Class Form1
     ''' longer listed, the first entry is selected.
     ''' </summary>
     Private Sub COMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COMToolStripMenuItem.Click
-        Dim com_temp As Integer
-        com_temp = COMToolStripMenuItem.ComboBox.SelectedIndex
+        Dim com_temp As String
+        com_temp = COMToolStripMenuItem.ComboBox.Text
         Me.COMToolStripMenuItem.ComboBox.Items.Clear()
         Call GetSerialPortNames()
-        If (-1 = Me.COMToolStripMenuItem.ComboBox.FindString(Me.COMToolStripMenuItem.ComboBox.Text)) Then
+        If (-1 = Me.COMToolStripMenuItem.ComboBox.FindStringExact(com_temp)) Then
             Me.COMToolStripMenuItem.ComboBox.SelectedIndex = 0
         Else
-            Me.COMToolStripMenuItem.ComboBox.SelectedIndex = com_temp
+            Me.COMToolStripMenuItem.ComboBox.SelectedIndex = Me.COMToolStripMenuItem.ComboBox.FindStringExact(com_temp)
         End If
         COM_SelectIndex = COMToolStripMenuItem.ComboBox.SelectedIndex
     End Sub
@@ -503,6 +506,7 @@ Partial Public Class Form1
         brush = New SolidBrush(DataGridView1.RowHeadersDefaultCellStyle.ForeColor)
         ' Row numbers are drawn 1-based in the row header.
         e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView1.DefaultCellStyle.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
     '==================
@@ -547,7 +551,7 @@ Partial Public Class Form1
         Me.OpenFileDialog1.FileName = "" '避免打开频道文件时，文件名保存上次保存的文件名
         Me.OpenFileDialog1.Filter = ("f_save files (*.dac)|*.dac")
         Try
-            Me.OpenFileDialog1.InitialDirectory = Me.SaveFileDialog1.FileName
+            Me.OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(Me.SaveFileDialog1.FileName)
         Catch ex As Exception
             Me.OpenFileDialog1.InitialDirectory = "C:\"
         End Try

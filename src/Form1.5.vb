@@ -352,7 +352,7 @@ Debugging1:
             Channel_Data_Byte(Address + 0) = Temp_TAB(1)
             Channel_Data_Byte(Address + 1) = Temp_TAB(0)
         Else
-            If "D" = Temp_string.ToString.Substring(0, 1) Then
+            If "D" = Mid(Temp_string, 1, 1) Then
                 ' Text must be "D", three octal digits, then "N" or "I". A shorter string throws
                 ' at Substring(4, 1).
                 Temp_Value = Temp_string.ToString.Substring(1, 3)
@@ -484,9 +484,11 @@ Debugging1:
         Dim Temp_Value As Integer = 0
         Do
 
-            If TEMP_String.Chars(I) = "|" Then
+            ' Characters that are neither a note, "0", "@" nor a modifier, such as "|" or a space,
+            ' are skipped.
+            Do While InStr("01234567@-_.", TEMP_String.Chars(I)) = 0
                 I += 1
-            End If
+            Loop
             If TEMP_String.Chars(I) = "0" Or TEMP_String.Chars(I) = "@" Then
                 Temp_TAB(0) = Temp_Value
                 Temp_TAB(1) = MuteDelay

@@ -206,12 +206,11 @@ Partial Public Class Form1
                 status_gbk = status_gbk.Replace("-", "")
                 TextBox频段2密码.Text = status_gbk
 
-                ' Substring throws when the frequency text has fewer than three characters. The
-                ' empty Catch then leaves the remaining boxes unchanged, so band 2 is skipped too
-                ' if band 1 fails.
+                ' The first three characters of each band frequency; a band whose frequency is
+                ' erased or out of range leaves its box empty.
                 Try
-                    TextBox频段频率1.Text = Channel_Freq(8192).ToString.Substring(0, 3)
-                    TextBox频段2频率.Text = Channel_Freq(9472).ToString.Substring(0, 3)
+                    TextBox频段频率1.Text = Mid(Channel_Freq(8192), 1, 3)
+                    TextBox频段2频率.Text = Mid(Channel_Freq(9472), 1, 3)
                 Catch ex As Exception
                 End Try
             Else
@@ -587,14 +586,15 @@ Partial Public Class Form1
 
         If F_Debugging = False Then
             If F_WriteParrword = False Then
-                ' The VFO record at 3376, laid out like a channel record; its offset is at 3256.
-                Channel_Freq_Write(C_FRAddress, CDbl(TextBox接收频率.Text))
-                Channel_Freq_Write(C_FRAddress + 4, CDbl(TextBox发射频率.Text))
+                ' The VFO record at 3376, laid out like a channel record; its offset is at 3256. Val
+                ' gives 0 for an empty box.
+                Channel_Freq_Write(C_FRAddress, Val(TextBox接收频率.Text))
+                Channel_Freq_Write(C_FRAddress + 4, Val(TextBox发射频率.Text))
                 CTCSS_DCS_Freq_Write(C_FRAddress + 8, ComboBox亚音频解码.Text)
                 CTCSS_DCS_Freq_Write(C_FRAddress + 10, ComboBox亚音频编码.Text)
                 CH_Flag_Write(C_FRAddress, ComboBox繁忙禁发.SelectedIndex, ComboBox宽窄带.SelectedIndex, ComboBox扫描添加.SelectedIndex,
                               ComboBox发射功率.SelectedIndex, ComboBoxDTMF.SelectedIndex, ComboBox倒频.SelectedIndex, ComboBox差频方向.SelectedIndex)
-                SFT_Freq_Write(C_OFFSETAddress, CDbl(TextBox差频值.Text))
+                SFT_Freq_Write(C_OFFSETAddress, Val(TextBox差频值.Text))
 
                 ' A channel without a receive frequency is erased: record and name all FF, in-use
                 ' and scan-add bits cleared. Val gives 0 for an empty transmit cell, read back as "".

@@ -503,9 +503,9 @@ Partial Public Class Form1
     Private Sub TextBox发射频率_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox发射频率.LostFocus
 
         Dim freq As Double
-        ' An empty box falls back to 144. A result of 0 from Freq_Change_Value is treated as
-        ' rejected and also falls back to 144 after the message.
-        If TextBox发射频率.Text = "" Then
+        ' An empty or non-numeric box falls back to 144. A result of 0 from Freq_Change_Value is
+        ' treated as rejected and also falls back to 144 after the message.
+        If Not IsNumeric(TextBox发射频率.Text) Then
             freq = 144
         Else
             freq = CDbl(TextBox发射频率.Text)
@@ -517,14 +517,14 @@ Partial Public Class Form1
 
         End If
         ' Stored as fixed text, e.g. 145.5 becomes "145.50000"; Get_SFT_Freq then rereads both
-        ' boxes to rebuild the offset.
+        ' boxes to rebuild the offset, once the other box holds a number too.
         TextBox发射频率.Text = String.Format("{0:000.00000}", freq)
-        Get_SFT_Freq(TextBox发射频率.Text, TextBox接收频率.Text)
+        If IsNumeric(TextBox接收频率.Text) Then Get_SFT_Freq(TextBox发射频率.Text, TextBox接收频率.Text)
 
     End Sub
     Private Sub TextBox接收频率_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox接收频率.LostFocus
         Dim freq As Double
-        If TextBox接收频率.Text = "" Then
+        If Not IsNumeric(TextBox接收频率.Text) Then
             freq = 144
         Else
             freq = CDbl(TextBox接收频率.Text)
@@ -536,7 +536,7 @@ Partial Public Class Form1
 
         End If
         TextBox接收频率.Text = String.Format("{0:000.00000}", freq)
-        Get_SFT_Freq(TextBox发射频率.Text, TextBox接收频率.Text)
+        If IsNumeric(TextBox发射频率.Text) Then Get_SFT_Freq(TextBox发射频率.Text, TextBox接收频率.Text)
     End Sub
 
     ''' <summary>
@@ -565,43 +565,45 @@ Partial Public Class Form1
     Private Sub ComboBox差频方向_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox差频方向.LostFocus
         Dim sft As Double
         Dim ua As Integer
-        If TextBox差频值.Text = "" Then
+        If Not IsNumeric(TextBox差频值.Text) Then
             sft = 0
         Else
             sft = CDbl(TextBox差频值.Text)
 
         End If
-        ' The offset is applied to the receive frequency; if the result is rejected (0) the
-        ' channel falls back to simplex: TX = RX, offset zero, direction 0.
-        Select Case ComboBox差频方向.SelectedIndex
-            Case 0
-                TextBox发射频率.Text = TextBox接收频率.Text
-            Case 2
-                sft = CDbl(TextBox接收频率.Text) - sft
-                sft = CDbl(Freq_Change_Value(sft, MaxFreq, MinFreq))
-                If sft = 0 Then
+        ' The offset is applied to the receive frequency once that holds a number; if the result
+        ' is rejected (0) the channel falls back to simplex: TX = RX, offset zero, direction 0.
+        If IsNumeric(TextBox接收频率.Text) Then
+            Select Case ComboBox差频方向.SelectedIndex
+                Case 0
                     TextBox发射频率.Text = TextBox接收频率.Text
-                    TextBox差频值.Text = String.Format("{0:000.00000}", 0.0)
-                    ComboBox差频方向.SelectedIndex = 0
-                Else
-                    TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
-                End If
-            Case 1
-                sft = CDbl(TextBox接收频率.Text) + sft
-                sft = CDbl(Freq_Change_Value(sft, MaxFreq, MinFreq))
-                If sft = 0 Then
-                    TextBox发射频率.Text = TextBox接收频率.Text
-                    TextBox差频值.Text = String.Format("{0:000.00000}", 0.0)
-                    ComboBox差频方向.SelectedIndex = 0
-                Else
-                    TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
-                End If
-        End Select
+                Case 2
+                    sft = CDbl(TextBox接收频率.Text) - sft
+                    sft = CDbl(Freq_Change_Value(sft, MaxFreq, MinFreq))
+                    If sft = 0 Then
+                        TextBox发射频率.Text = TextBox接收频率.Text
+                        TextBox差频值.Text = String.Format("{0:000.00000}", 0.0)
+                        ComboBox差频方向.SelectedIndex = 0
+                    Else
+                        TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
+                    End If
+                Case 1
+                    sft = CDbl(TextBox接收频率.Text) + sft
+                    sft = CDbl(Freq_Change_Value(sft, MaxFreq, MinFreq))
+                    If sft = 0 Then
+                        TextBox发射频率.Text = TextBox接收频率.Text
+                        TextBox差频值.Text = String.Format("{0:000.00000}", 0.0)
+                        ComboBox差频方向.SelectedIndex = 0
+                    Else
+                        TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
+                    End If
+            End Select
+        End If
 
     End Sub
     Private Sub TextBox差频值_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox差频值.LostFocus
         Dim sft As Double
-        If TextBox差频值.Text = "" Then
+        If Not IsNumeric(TextBox差频值.Text) Then
             sft = 0
         Else
             sft = CDbl(TextBox差频值.Text)
@@ -612,16 +614,18 @@ Partial Public Class Form1
         End If
         TextBox差频值.Text = String.Format("{0:000.00000}", sft)
         Dim ua As Integer
-        Select Case ComboBox差频方向.SelectedIndex
-            Case 0
-            Case 2
-                sft = CDbl(TextBox接收频率.Text) - sft
-                TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
+        If IsNumeric(TextBox接收频率.Text) Then
+            Select Case ComboBox差频方向.SelectedIndex
+                Case 0
+                Case 2
+                    sft = CDbl(TextBox接收频率.Text) - sft
+                    TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
 
-            Case 1
-                sft = CDbl(TextBox接收频率.Text) + sft
-                TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
-        End Select
+                Case 1
+                    sft = CDbl(TextBox接收频率.Text) + sft
+                    TextBox发射频率.Text = String.Format("{0:000.00000}", sft)
+            End Select
+        End If
 
     End Sub
 

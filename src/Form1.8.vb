@@ -183,10 +183,10 @@ Partial Public Class Form1
             ' cell whose value is not among its Items raises a DataError.
             If Not Column亚音频解码.Items.Contains(e.FormattedValue) = True Then
                 ' 亚音频解码第一项添加文本
-                Column亚音频解码.Items.Add(StrData)
+                If Not Column亚音频解码.Items.Contains(StrData) Then Column亚音频解码.Items.Add(StrData)
                 '   填该单元的内容
                 DataGridView1.Item("Column亚音频解码", I_temp).Value = StrData
-                If Not Column亚音频编码.Items.Contains(e.FormattedValue) = True Then
+                If Not Column亚音频编码.Items.Contains(StrData) = True Then
                     Column亚音频编码.Items.Add(StrData)
                 End If
             End If
@@ -194,9 +194,9 @@ Partial Public Class Form1
         If DataGridView1.CurrentCell.ColumnIndex = 3 Then
 
             If Not Column亚音频编码.Items.Contains(e.FormattedValue) = True Then
-                Column亚音频编码.Items.Add(StrData)
+                If Not Column亚音频编码.Items.Contains(StrData) Then Column亚音频编码.Items.Add(StrData)
                 DataGridView1.Item("Column亚音频编码", I_temp).Value = StrData
-                If Not Column亚音频解码.Items.Contains(e.FormattedValue) = True Then
+                If Not Column亚音频解码.Items.Contains(StrData) = True Then
                     Column亚音频解码.Items.Add(StrData)
                 End If
             End If

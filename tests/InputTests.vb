@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-''' <summary>Issue 7: the settings boxes' own key and leave rules, as the user types into them.</summary>
+''' <summary>Issues 7 and 11: the settings boxes' own key and leave rules, as the user types into them.</summary>
 <Collection("Program")>
 Public Class InputTests
 
@@ -42,5 +42,23 @@ Public Class InputTests
             End Sub)
         Assert.Equal("124", Ask(Function() f.TextBoxPTTID.Text))
         Assert.Equal(New Object() {0, 1}, Ask(Function() f.ComboBox频段号.Items.Cast(Of Object).ToArray()))
+    End Sub
+
+    <Fact>
+    Public Sub VfoFrequencyBoxTakesALoneDotAsEmptyBesideAnEmptyBox()
+        Dim f = Main
+        Run(Sub()
+                f.TextBox发射频率.Text = ""
+                TypeAndLeave(f.TextBox接收频率, ".")
+                Raise(f.TextBox接收频率, "OnLostFocus", EventArgs.Empty)
+            End Sub)
+        Assert.Equal("144.00000", Ask(Function() f.TextBox接收频率.Text))
+    End Sub
+
+    <Fact>
+    Public Sub MusicTableSkipsCharactersItDoesNotKnow()
+        Dim f = Main
+        Run(Sub() f.GetMusicTAB("1 2,0", 10, 5))
+        Assert.Equal({2, 5, 7, 10, 1, 10, 255, 255}, SMP328U04.Temp_TAB.Take(8).ToArray())
     End Sub
 End Class

@@ -56,6 +56,7 @@ Public Class ProgramTests
         Run(Sub()
                 f.恢复出厂设置ToolStripMenuItem.PerformClick()
                 f.DataGridView1.Item("Column信道别名", 2).Value = "HOME"
+                f.DataGridView1.Item("Column信道别名", 3).Value = Nothing
                 f.ComboBox静噪等级.SelectedIndex = 7
                 f.CheckBox省电.Checked = False
                 f.WriteLine_Text(file)
@@ -64,6 +65,7 @@ Public Class ProgramTests
             End Sub)
         Assert.Equal("HOME", Ask(Function() CStr(f.DataGridView1.Item("Column信道别名", 2).Value)))
         Assert.Equal("136.02500", Ask(Function() CStr(f.DataGridView1.Item("Column接收频率", 2).Value)))
+        Assert.Equal("", Ask(Function() CStr(f.DataGridView1.Item("Column信道别名", 3).Value)))
         Assert.Equal(7, Ask(Function() f.ComboBox静噪等级.SelectedIndex))
         Assert.False(Ask(Function() f.CheckBox省电.Checked))
     End Sub

@@ -83,6 +83,20 @@ Public Class RadioTests
     End Sub
 
     <Fact>
+    Public Sub PortMenuKeepsTheShownPortAfterOneBeforeItIsGone()
+        Dim c = Ask(Function() Main.COMToolStripMenuItem.ComboBox)
+        Dim last As Object = Nothing
+        Run(Sub()
+                Raise(Main.COMToolStripMenuItem, "OnClick", EventArgs.Empty)
+                last = c.Items(c.Items.Count - 1)
+                c.Items.Insert(0, "/dev/gone")
+                c.SelectedIndex = c.Items.Count - 1
+                Raise(Main.COMToolStripMenuItem, "OnClick", EventArgs.Empty)
+            End Sub)
+        Assert.Equal(last, Ask(Function() c.SelectedItem))
+    End Sub
+
+    <Fact>
     Public Sub PasswordReadShowsTheStoredPassword()
         Dim b = Blank()
         b(172) = AscW("7") : b(173) = AscW("0") : b(174) = AscW("8")

@@ -32,6 +32,10 @@ Public Class WriteTests
             Run(Sub() f.CTCSS_DCS_Freq_Write(3384, t))
             Assert.Equal(t, Ask(Function() CStr(f.CTCSS_DCS_Freq(3384, "OFF"))))
         Next
+        Run(Sub()
+                f.CTCSS_DCS_Freq_Write(3384, "88.5")
+                f.CTCSS_DCS_Freq_Write(3384, "")
+            End Sub)
         Assert.Equal(&HFF, Channel_Data_Byte(3384))
     End Sub
 
