@@ -325,17 +325,17 @@ Partial Public Class Form1
         ' The timer is enabled before the start byte goes out, and RSR232_Exit is what disables it
         ' again.
         Timer1.Enabled = True
-        RSR232Time = 300
+        RSR232Time = C_UART_TIMEOUT
         Time_Count = 0
         ' Each 16-byte block is one step. For example, page 1, add 32 gives (256 + 32) / 16 = 18.
-        ChannelNo = (page * 256 + add) / 16 '求参数对应的通道号
+        ChannelNo = (page * 256 + add) / C_UART_RWDATALength '求参数对应的通道号
         JianDouValue = 0
         RSR232Com = com
         RSR232Page = page
         RSR232Add = add
         ' This is the block size that Get_RSR232_Address uses to advance through memory in the
         ' sequential case.
-        RSR232ByteJS = 16
+        RSR232ByteJS = C_UART_RWDATALength
         Rsr232Received_JS = 1
         DataTAB_Index = 0
         Rsr232ReceivedBuffe_Index = 0
@@ -347,7 +347,7 @@ Partial Public Class Form1
         ' read buffer.
         SerialPort1.DiscardNull = True
         ' The session opens with this single byte, which carries no checksum.
-        Rsr232SendBuffe(0) = &HA5
+        Rsr232SendBuffe(0) = C_UART_COM_START
         SerialPort1.Write(Rsr232SendBuffe, 0, 1)
     End Sub
     ''' <summary>
@@ -358,9 +358,9 @@ Partial Public Class Form1
         RSR232_Exit()
         Select Case RSR232Com
 
-            Case &H52 '读
+            Case C_UART_COM_READDATA '读
                 Call FormClose("读频提示框")
-            Case &H55
+            Case C_UART_COM_WRITEDATA
                 Call FormClose("写频提示框")
 
         End Select
@@ -370,7 +370,7 @@ Partial Public Class Form1
         Timer1.Enabled = False
         F_RSR232_End = False
         F_RSR232_EndOver = False
-        RSR232Time = 300
+        RSR232Time = C_UART_TIMEOUT
         Time_Count = 0
         RSR232Stact = 0
         RSR232Page = 0
@@ -406,7 +406,7 @@ Partial Public Class Form1
     ''' &amp;H01 Xor &amp;H01 = &amp;H43.
     ''' </summary>
     Public Sub RSR232_SendCom(ByVal CloseCom As Byte)
-        Rsr232SendBuffe(0) = &H53
+        Rsr232SendBuffe(0) = C_UART_COM_CLOSE
         Rsr232SendBuffe(1) = RSR232Page
         Rsr232SendBuffe(2) = RSR232Add
         Rsr232SendBuffe(3) = 1
@@ -482,13 +482,13 @@ Partial Public Class Form1
 
             Dim add_lim As Int32
             Select Case RSR232Com
-                Case &H55
+                Case C_UART_COM_WRITEDATA
                     If Type_Mode <> 0 Then
                         add_lim = &H2010
                     Else
                         add_lim = &H2010
                     End If
-                Case &H52
+                Case C_UART_COM_READDATA
                     If Type_Mode <> 0 Then
                         add_lim = &H2010
                     Else

@@ -269,12 +269,12 @@ Partial Public Class Form1
         RSR232Time -= 1 : Time_Count += 1
 
         ' Once F_RSR232_End is set, the transfer ends over two ticks: the first sends the closing
-        ' command and sets F_RSR232_EndOver, the next exits. Only the 82 path then calls
-        ' Channel_Data_Read; 82 pairs with the read dialog and 85 with the write dialog, as the
-        ' progress branch below shows.
+        ' command and sets F_RSR232_EndOver, the next exits. Only a read then calls
+        ' Channel_Data_Read; a read pairs with the read dialog and a write with the write dialog,
+        ' as the progress branch below shows.
         If F_RSR232_End Then
             Select Case RSR232Com
-                Case 82
+                Case C_UART_COM_READDATA
                     If F_RSR232_EndOver Then
                         RSR232_OverTime_Exit()
                         Channel_Data_Read()
@@ -282,7 +282,7 @@ Partial Public Class Form1
                         RSR232_SendCom(0)
                         F_RSR232_EndOver = True
                     End If
-                Case 85
+                Case C_UART_COM_WRITEDATA
                     If F_RSR232_EndOver Then
                         RSR232_OverTime_Exit()
 
@@ -337,7 +337,7 @@ Partial Public Class Form1
                 SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
 
                 ' Reloads the timeout for the new port: 300 ticks before the next switch.
-                RSR232Time = 300
+                RSR232Time = C_UART_TIMEOUT
 
                 SerialPort1.Open()
                 UART_Send_COM_START()
@@ -357,11 +357,11 @@ Partial Public Class Form1
 
                 Case Else
                     Select Case RSR232Com
-                        Case 82
+                        Case C_UART_COM_READDATA
                             读频提示框.ProgressBar读频.Value = JianDouValue
 
                             读频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", JianDouValue)
-                        Case 85
+                        Case C_UART_COM_WRITEDATA
                             写频提示框.ProgressBar写频.Value = JianDouValue
                             写频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", JianDouValue)
 
@@ -632,7 +632,7 @@ Partial Public Class Form1
     Private Sub TextBoxPTTID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxPTTID.KeyPress
         ' Accepts digits, #, *, A–D in either case and backspace (ChrW(8)); every other key is
         ' swallowed.
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = "#" Or e.KeyChar = "*" Or e.KeyChar = "A" Or e.KeyChar = "B" Or e.KeyChar = "C" Or e.KeyChar = "D" Or e.KeyChar = ChrW(8) Or e.KeyChar = "a" Or e.KeyChar = "b" Or e.KeyChar = "c" Or e.KeyChar = "d" Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = "#" Or e.KeyChar = "*" Or e.KeyChar = "A" Or e.KeyChar = "B" Or e.KeyChar = "C" Or e.KeyChar = "D" Or e.KeyChar = ChrW(Keys.Back) Or e.KeyChar = "a" Or e.KeyChar = "b" Or e.KeyChar = "c" Or e.KeyChar = "d" Then
             e.Handled = False
         Else
             e.Handled = True

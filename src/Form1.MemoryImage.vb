@@ -30,29 +30,29 @@ Partial Public Class Form1
         ' F_ReadParrword is set, or calibration data in debug mode.
         If F_Debugging = False Then
             If F_ReadParrword = False Then
-                TextBox接收频率.Text = Channel_Freq(3376)
-                TextBox发射频率.Text = Channel_Freq(3380)
-                ComboBox亚音频解码.Text = CTCSS_DCS_Freq(3384, ComboBox亚音频解码.Items(0))
-                ComboBox亚音频编码.Text = CTCSS_DCS_Freq(3386, ComboBox亚音频编码.Items(0))
+                TextBox接收频率.Text = Channel_Freq(C_FRAddress)
+                TextBox发射频率.Text = Channel_Freq(C_FRAddress + 4)
+                ComboBox亚音频解码.Text = CTCSS_DCS_Freq(C_FRAddress + 8, ComboBox亚音频解码.Items(0))
+                ComboBox亚音频编码.Text = CTCSS_DCS_Freq(C_FRAddress + 10, ComboBox亚音频编码.Items(0))
                 ' The VFO record at 3376 uses the same layout as a channel record. Byte 3388 packs
                 ' busy lock in bits 0-1, bandwidth in bit 2, scan add in bit 4, power in bit 5 and
                 ' DTMF in bit 7; e.g. &HA5 gives 1, 1, 0, 1, 1.
-                ComboBox繁忙禁发.SelectedIndex = Channel_Data_Byte(3388) And (Bit0 Or Bit1)
-                ComboBox宽窄带.SelectedIndex = (Channel_Data_Byte(3388) And Bit2) >> 2
-                ComboBox扫描添加.SelectedIndex = (Channel_Data_Byte(3388) And Bit4) >> 4
-                ComboBox发射功率.SelectedIndex = (Channel_Data_Byte(3388) And Bit5) >> 5
-                ComboBoxDTMF.SelectedIndex = (Channel_Data_Byte(3388) And Bit7) >> 7
-                ComboBox倒频.SelectedIndex = (Channel_Data_Byte(3389) And Bit5) >> 5
-                ComboBox差频方向.SelectedIndex = (Channel_Data_Byte(3389) And (Bit3 Or Bit4)) >> 3
-                TextBox差频值.Text = SFT_Freq(3256)
+                ComboBox繁忙禁发.SelectedIndex = Channel_Data_Byte(C_FRAddress + 12) And (Bit0 Or Bit1)
+                ComboBox宽窄带.SelectedIndex = (Channel_Data_Byte(C_FRAddress + 12) And Bit2) >> 2
+                ComboBox扫描添加.SelectedIndex = (Channel_Data_Byte(C_FRAddress + 12) And Bit4) >> 4
+                ComboBox发射功率.SelectedIndex = (Channel_Data_Byte(C_FRAddress + 12) And Bit5) >> 5
+                ComboBoxDTMF.SelectedIndex = (Channel_Data_Byte(C_FRAddress + 12) And Bit7) >> 7
+                ComboBox倒频.SelectedIndex = (Channel_Data_Byte(C_FRAddress + 13) And Bit5) >> 5
+                ComboBox差频方向.SelectedIndex = (Channel_Data_Byte(C_FRAddress + 13) And (Bit3 Or Bit4)) >> 3
+                TextBox差频值.Text = SFT_Freq(C_OFFSETAddress)
 
                 ' Each channel is a 16-byte record from 3392: receive frequency at +0, transmit at
                 ' +4, decode tone at +8, encode tone at +10, and flags at +12 and +13. Names are 8
                 ' bytes each from 6592; e.g. channel 2 starts at 3424 and its name at 6608.
                 For i = 0 To CHSUM - 1 Step 1
 
-                    DataGridView1.Item("Column接收频率", i).Value() = Channel_Freq(i * 16 + 3392)
-                    DataGridView1.Item("Column发射频率", i).Value() = Channel_Freq(i * 16 + 3392 + 4)
+                    DataGridView1.Item("Column接收频率", i).Value() = Channel_Freq(i * 16 + C_CHAddress)
+                    DataGridView1.Item("Column发射频率", i).Value() = Channel_Freq(i * 16 + C_CHAddress + 4)
 
                     F_None = False
                     ' F_None is reset for each channel. Either an empty receive frequency or a
@@ -61,7 +61,7 @@ Partial Public Class Form1
                     If "" = DataGridView1.Item("Column接收频率", i).Value() Then
                         F_None = True
                     End If
-                    If CHStatus_Read(i, &HCE0) Then
+                    If CHStatus_Read(i, C_CHSaveTabAddress) Then
                     Else
                         F_None = True
                     End If
@@ -70,30 +70,30 @@ Partial Public Class Form1
                     Else
                         ' A combo box cell only accepts values that are in its column's Items, so
                         ' a tone code not yet listed is added before it is assigned to the cell.
-                        If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq((i * 16 + 3392 + 8), Column亚音频解码.Items(0))) Then
+                        If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq((i * 16 + C_CHAddress + 8), Column亚音频解码.Items(0))) Then
                         Else
-                            Column亚音频解码.Items.Add(CTCSS_DCS_Freq((i * 16 + 3392 + 8), Column亚音频解码.Items(0)))
+                            Column亚音频解码.Items.Add(CTCSS_DCS_Freq((i * 16 + C_CHAddress + 8), Column亚音频解码.Items(0)))
                         End If
-                        DataGridView1.Item("Column亚音频解码", i).Value() = CTCSS_DCS_Freq((i * 16 + 3392 + 8), Column亚音频解码.Items(0))
+                        DataGridView1.Item("Column亚音频解码", i).Value() = CTCSS_DCS_Freq((i * 16 + C_CHAddress + 8), Column亚音频解码.Items(0))
 
-                        If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq((i * 16 + 3392 + 10), Column亚音频编码.Items(0))) Then
+                        If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq((i * 16 + C_CHAddress + 10), Column亚音频编码.Items(0))) Then
                         Else
-                            Column亚音频编码.Items.Add(CTCSS_DCS_Freq((i * 16 + 3392 + 10), Column亚音频编码.Items(0)))
+                            Column亚音频编码.Items.Add(CTCSS_DCS_Freq((i * 16 + C_CHAddress + 10), Column亚音频编码.Items(0)))
                         End If
-                        DataGridView1.Item("Column亚音频编码", i).Value() = CTCSS_DCS_Freq((i * 16 + 3392 + 10), Column亚音频编码.Items(0))
+                        DataGridView1.Item("Column亚音频编码", i).Value() = CTCSS_DCS_Freq((i * 16 + C_CHAddress + 10), Column亚音频编码.Items(0))
                         ' The masked bits index the column's Items, so every value the field can
                         ' hold needs a matching entry or the lookup throws.
-                        DataGridView1.Item("Column繁忙禁发", i).Value() = Column繁忙禁发.Items(Channel_Data_Byte(i * 16 + 3392 + 12) And (Bit0 Or Bit1))
-                        DataGridView1.Item("Column宽窄带", i).Value() = Column宽窄带.Items((Channel_Data_Byte(i * 16 + 3392 + 12) And Bit2) >> 2)
-                        DataGridView1.Item("Column扫描添加", i).Value() = Column扫描添加.Items((Channel_Data_Byte(i * 16 + 3392 + 12) And Bit4) >> 4)
-                        DataGridView1.Item("Column发射功率", i).Value() = Column发射功率.Items((Channel_Data_Byte(i * 16 + 3392 + 12) And Bit5) >> 5)
-                        DataGridView1.Item("ColumnDTMF", i).Value() = ColumnDTMF.Items((Channel_Data_Byte(i * 16 + 3392 + 12) And Bit7) >> 7)
-                        DataGridView1.Item("Column倒频", i).Value() = Column倒频.Items((Channel_Data_Byte(i * 16 + 3392 + 13) And Bit5) >> 5)
-                        DataGridView1.Item("Column信道别名", i).Value() = Channel_Name(i * 8 + 6592)
+                        DataGridView1.Item("Column繁忙禁发", i).Value() = Column繁忙禁发.Items(Channel_Data_Byte(i * 16 + C_CHAddress + 12) And (Bit0 Or Bit1))
+                        DataGridView1.Item("Column宽窄带", i).Value() = Column宽窄带.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit2) >> 2)
+                        DataGridView1.Item("Column扫描添加", i).Value() = Column扫描添加.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit4) >> 4)
+                        DataGridView1.Item("Column发射功率", i).Value() = Column发射功率.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit5) >> 5)
+                        DataGridView1.Item("ColumnDTMF", i).Value() = ColumnDTMF.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit7) >> 7)
+                        DataGridView1.Item("Column倒频", i).Value() = Column倒频.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 13) And Bit5) >> 5)
+                        DataGridView1.Item("Column信道别名", i).Value() = Channel_Name(i * 8 + C_CHNameAddress)
                     End If
                 Next
 
-                n_addr = 3376 - 96
+                n_addr = C_FRAddress - 96
                 ' n_addr is 3280, 96 bytes below the VFO record. These bytes are used directly as
                 ' SelectedIndex, which must be below the item count or the assignment throws.
                 ' Offset 14 is not read.
@@ -209,13 +209,13 @@ Partial Public Class Form1
                 ' The first three characters of each band frequency; a band whose frequency is
                 ' erased or out of range leaves its box empty.
                 Try
-                    TextBox频段频率1.Text = Mid(Channel_Freq(8192), 1, 3)
-                    TextBox频段2频率.Text = Mid(Channel_Freq(9472), 1, 3)
+                    TextBox频段频率1.Text = Mid(Channel_Freq(C_I2C_ADD_CHDATA_BandNo1), 1, 3)
+                    TextBox频段2频率.Text = Mid(Channel_Freq(C_I2C_ADD_CHDATA_BandNo2), 1, 3)
                 Catch ex As Exception
                 End Try
             Else
                 ' Only the three bytes at 172..174 are taken as the programming password.
-                n_addr = 172
+                n_addr = C_ParrwordAddress
                 ReDim nchar8(7)
                 For n = 0 To 2 Step 1
                     nchar8(n) = Channel_Data_Byte(n + n_addr)
@@ -638,7 +638,7 @@ Partial Public Class Form1
                     End If
                 Next
 
-                n_addr = 3376 - 96
+                n_addr = C_FRAddress - 96
                 ' Settings bytes 3280..3295 with the read's masks; offset 14 is left alone.
                 Channel_Data_Byte(n_addr) = ComboBox自动关机.SelectedIndex
                 Channel_Data_Byte(n_addr + 1) = ComboBox静噪等级.SelectedIndex

@@ -16,8 +16,8 @@ Partial Public Class Form1
         SerialPort1.Read(Rsr232ReceivedBuffe, Rsr232ReceivedBuffe_Index, Rsr232Received_JS)
         Select Case RSR232Stact
             Case 0
-                If Rsr232ReceivedBuffe(0) = &HA2 Then
-                    RSR232Time = 300
+                If Rsr232ReceivedBuffe(0) = C_UART_COM_TURE Then
+                    RSR232Time = C_UART_TIMEOUT
                     RSR232Stact = 1
                     Rsr232Received_JS = 18
                     ' Nulls are dropped only while waiting for the password reply. Every later
@@ -31,7 +31,7 @@ Partial Public Class Form1
 
                     Rsr232SendBuffe(3) = Get_XOR(Rsr232SendBuffe, 3)
                     SerialPort1.Write(Rsr232SendBuffe, 0, 4)
-                ElseIf Rsr232ReceivedBuffe(0) = &HA1 Then
+                ElseIf Rsr232ReceivedBuffe(0) = C_UART_COM_ERROR Then
                     Rsr232Received_JS = 1
                     UART_Send_COM_START()
                 End If
@@ -54,7 +54,7 @@ Partial Public Class Form1
                     RSR232_OverTime_Exit()
                     Exit Sub
                 End If
-                RSR232Time = 300
+                RSR232Time = C_UART_TIMEOUT
                 RSR232Stact = 2
                 SerialPort1.DiscardNull = False
                 Rsr232SendBuffe(0) = RSR232Com
@@ -63,7 +63,7 @@ Partial Public Class Form1
                 Rsr232SendBuffe(3) = RSR232ByteJS
                 JianDouValue += RSR232ByteJS
                 Select Case RSR232Com
-                    Case &H55        '写数据(16位)
+                    Case C_UART_COM_WRITEDATA        '写数据(16位)
                         Rsr232Received_JS = 1
                         For I = 0 To Rsr232SendBuffe(3) - 1
                             Rsr232SendBuffe((I) + 4) = Channel_Data_Byte(Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2) + I)
@@ -74,7 +74,7 @@ Partial Public Class Form1
                         Rsr232SendBuffe((Rsr232SendBuffe(3)) + 4) = Get_XOR(Rsr232SendBuffe, (Rsr232SendBuffe(3)) + 4)
                         SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
                         Get_RSR232_Address()
-                    Case &H52        '读数据(16位)
+                    Case C_UART_COM_READDATA        '读数据(16位)
                         Rsr232Received_JS = 1
                         Rsr232SendBuffe(4) = Get_XOR(Rsr232SendBuffe, 4)
                         SerialPort1.Write(Rsr232SendBuffe, 0, 5)
@@ -83,10 +83,10 @@ Partial Public Class Form1
             Case 2
                 SerialPort1.DiscardNull = False
                 Select Case RSR232Com
-                    Case &H55
+                    Case C_UART_COM_WRITEDATA
                         Select Case Rsr232ReceivedBuffe(0)
-                            Case &HA2
-                                RSR232Time = 300
+                            Case C_UART_COM_TURE
+                                RSR232Time = C_UART_TIMEOUT
                                 JianDouValue += RSR232ByteJS
                                 SerialPort1.DiscardNull = False
                                 Rsr232Received_JS = 1
@@ -118,12 +118,12 @@ Debugging1:
                                 For I = 0 To Rsr232SendBuffe(3) - 1
                                     Rsr232SendBuffe((I) + 4) = Channel_Data_Byte(Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2) + I)
                                 Next
-                                ' Channel blocks are 16 bytes apart from 3392. With CHSUM = 128
-                                ' the last one checked starts at 3392 + 127 * 16 = 5424. A block
+                                ' Channel blocks are 16 bytes apart from 3392. With CHSUM = 199
+                                ' the last one checked starts at 3392 + 198 * 16 = 6560. A block
                                 ' whose first 4 bytes are all FF is sent with a count of 1, so the
                                 ' frame is 6 bytes.
-                                If Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2) >= 3392 Then
-                                    If Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2) <= 3392 + (CHSUM - 1) * 16 Then
+                                If Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2) >= C_CHAddress Then
+                                    If Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2) <= C_CHAddress + (CHSUM - 1) * 16 Then
                                         If BitConverter.ToString(Rsr232SendBuffe, 4, 4) = "FF-FF-FF-FF" Then
                                             Rsr232SendBuffe(3) = 1
                                         End If
@@ -134,13 +134,13 @@ Debugging1:
 
                                 SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
                             ' An &HA1 reply resends the frame already in the buffer unchanged.
-                            Case &HA1
+                            Case C_UART_COM_ERROR
                                 SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
                         End Select
-                    Case &H52
+                    Case C_UART_COM_READDATA
                         Select Case Rsr232ReceivedBuffe(0)
-                            Case &H55                   '读数据(16位)
-                                RSR232Time = 300
+                            Case C_UART_COM_WRITEDATA                   '读数据(16位)
+                                RSR232Time = C_UART_TIMEOUT
                                 If Rsr232Received_JS = 1 Then
                                     ' The read reply comes in two parts: first the 1-byte code,
                                     ' then page, address, count, data and check byte (count + 4
@@ -170,7 +170,7 @@ Debugging1:
                                     Rsr232SendBuffe(4) = Get_XOR(Rsr232SendBuffe, (4))
                                     SerialPort1.Write(Rsr232SendBuffe, 0, 4 + 1)
                                 End If
-                            Case &HA1
+                            Case C_UART_COM_ERROR
                                 SerialPort1.Write(Rsr232SendBuffe, 0, 4 + 1)
                         End Select
                 End Select

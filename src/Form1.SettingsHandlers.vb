@@ -210,7 +210,7 @@ Partial Public Class Form1
     ''' swallowed.
     ''' </summary>
     Private Sub ComboBox亚音频编码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频编码.KeyPress
-        If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Or Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = Chr(8) Then
+        If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Or Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -257,7 +257,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub ComboBox亚音频解码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频解码.KeyPress
-        If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Or Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = Chr(8) Then
+        If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Or Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -308,28 +308,28 @@ Partial Public Class Form1
     ''' Band frequency and password boxes accept only digits and backspace.
     ''' </summary>
     Private Sub TextBox频段频率1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段频率1.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
         End If
     End Sub
     Private Sub TextBox频段2频率_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段2频率.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
         End If
     End Sub
     Private Sub TextBox频段1密码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段1密码.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
         End If
     End Sub
     Private Sub TextBox频段2密码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段2密码.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -483,7 +483,7 @@ Partial Public Class Form1
         ' The string is converted implicitly to Double. Text that is not numeric throws
         ' InvalidCastException.
         FrequRange = (TextBoxMinFreqRang.Text)
-        For Index = 0 To 198
+        For Index = 0 To CHSUM - 1
             If Index < 80 Then
                 ' The format gives three integer and five decimal digits. For example, 245.0125
                 ' becomes "245.01250".

@@ -52,7 +52,7 @@ Module publicva
     ''' <summary>
     ''' The bound 10768 gives indexes 0 to 10768, which covers every address up to C_DataTABSum.
     ''' </summary>
-    Public Channel_Data_Byte(10768) As Byte         '临时存放数据地址10768单元
+    Public Channel_Data_Byte(C_DataTABSum) As Byte         '临时存放数据地址10768单元
     ''' <summary>
     ''' The three password bytes match the three elements of Parrword_Byte_Tab.
     ''' </summary>
