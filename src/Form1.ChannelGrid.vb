@@ -264,7 +264,7 @@ Partial Public Class Form1
         DataGridView1.Item("ColumnDTMF", Ch_No_Rest).Value = Me.ColumnDTMF.Items(0)
         DataGridView1.Item("Column倒频", Ch_No_Rest).Value = Me.Column倒频.Items(0)
         ' Rows are 0-based, so row 0 is named CH.001.
-        DataGridView1.Item("Column信道别名", Ch_No_Rest).Value = "CH." + String.Format("{0:000}", Ch_No_Rest + 1).ToString
+        DataGridView1.Item("Column信道别名", Ch_No_Rest).Value = "CH." + String.Format("{0:000}", Ch_No_Rest + 1)
     End Sub
 
     Public Sub Channel_CLR()
@@ -348,14 +348,10 @@ Partial Public Class Form1
         Dim tbe As DataGridViewTextBoxEditingControl
         Dim tbe1 As DataGridViewTextBoxEditingControl
         If (DataGridView1.CurrentCell.ColumnIndex < 2) Then
-            tbe = New DataGridViewTextBoxEditingControl
-            tbe = e.Control
             tbe = e.Control
             RemoveHandler tbe.KeyPress, AddressOf Cells_KeyPress
             AddHandler tbe.KeyPress, AddressOf Cells_KeyPress
         ElseIf (DataGridView1.CurrentCell.ColumnIndex = 2) Or (DataGridView1.CurrentCell.ColumnIndex = 3) Then
-            EditCellComboBox = New DataGridViewComboBoxEditingControl
-            EditCellComboBox = e.Control
             EditCellComboBox = e.Control
             ' DropDown style lets a tone be typed as well as picked, limited to five characters.
             EditCellComboBox.DropDownStyle = ComboBoxStyle.DropDown
@@ -364,8 +360,6 @@ Partial Public Class Form1
             RemoveHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
             AddHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
         ElseIf (DataGridView1.CurrentCell.ColumnIndex = CHNameColumnIndex) Then
-            tbe1 = New DataGridViewTextBoxEditingControl
-            tbe1 = e.Control
             tbe1 = e.Control
             tbe1.CharacterCasing = CharacterCasing.Upper
             ' The flag is reset on every edit start, so the invalid-character message appears at
@@ -378,7 +372,7 @@ Partial Public Class Form1
 
     Private Sub Cells_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If (DataGridView1.CurrentCell.ColumnIndex = CHNameColumnIndex) Then
-            If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or Char.IsLetterOrDigit(e.KeyChar) Or (CStr(e.KeyChar) = ".") Or (CStr(e.KeyChar) = "+") Or (CStr(e.KeyChar) = "-") Or (CStr(e.KeyChar) = "*") Or (CStr(e.KeyChar) = "/") Or (CStr(e.KeyChar) = "#") Or (CStr(e.KeyChar) = "?") Then
+            If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or Char.IsLetterOrDigit(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "+") Or (e.KeyChar = "-") Or (e.KeyChar = "*") Or (e.KeyChar = "/") Or (e.KeyChar = "#") Or (e.KeyChar = "?") Then
                 e.Handled = False
             Else
                 e.Handled = True
@@ -392,13 +386,13 @@ Partial Public Class Form1
                 F_KeyPress = True
             End If
         Else
-            If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (CStr(e.KeyChar) = ".") Then
+            If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (e.KeyChar = ".") Then
                 e.Handled = False
             Else
                 ' The tone columns also accept the capital letters D, N and I. Everything else
                 ' except digits, '.' and backspace is dropped.
                 If DataGridView1.CurrentCellAddress.X = 2 Or DataGridView1.CurrentCellAddress.X = 3 Then
-                    If (CStr(e.KeyChar) = "D") Or (CStr(e.KeyChar) = "N") Or (CStr(e.KeyChar) = "I") Then
+                    If (e.KeyChar = "D") Or (e.KeyChar = "N") Or (e.KeyChar = "I") Then
                         e.Handled = False
                     Else
                         e.Handled = True
@@ -411,9 +405,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox发射频率_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox发射频率.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (CStr(e.KeyChar) = ".") Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (e.KeyChar = ".") Then
             ' A second decimal point is rejected, so the text holds at most one '.'.
-            If (CStr(e.KeyChar) = ".") And (InStr(TextBox发射频率.Text, ".") > 0) Then
+            If (e.KeyChar = ".") And (InStr(TextBox发射频率.Text, ".") > 0) Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -423,8 +417,8 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub TextBox接收频率_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox接收频率.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (CStr(e.KeyChar) = ".") Then
-            If (CStr(e.KeyChar) = ".") And (InStr(TextBox接收频率.Text, ".") > 0) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (e.KeyChar = ".") Then
+            If (e.KeyChar = ".") And (InStr(TextBox接收频率.Text, ".") > 0) Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -434,8 +428,8 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub TextBox差频值_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox差频值.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (CStr(e.KeyChar) = ".") Then
-            If (CStr(e.KeyChar) = ".") And (InStr(TextBox差频值.Text, ".") > 0) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Or (e.KeyChar = ".") Then
+            If (e.KeyChar = ".") And (InStr(TextBox差频值.Text, ".") > 0) Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -481,7 +475,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub COMToolStripMenuItem_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMToolStripMenuItem.MouseLeave
         ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
-        SerialPort1.PortName = Me.COMToolStripMenuItem.ComboBox.Text.ToString
+        SerialPort1.PortName = Me.COMToolStripMenuItem.ComboBox.Text
     End Sub
     '-----COM
     Private Sub GroupBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles GroupBox1.Paint

@@ -334,7 +334,7 @@ Partial Public Class Form1
 
                 ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
 
-                SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+                SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
 
                 ' Reloads the timeout for the new port: 300 ticks before the next switch.
                 RSR232Time = C_UART_TIMEOUT
@@ -554,7 +554,7 @@ Partial Public Class Form1
             Else
                 ComboBox差频方向.SelectedIndex = 1
             End If
-            sft = Math.Abs(CDbl(TX_Freq) - CDbl(RX_Freq))
+            sft = Math.Abs(TX_Freq - RX_Freq)
 
             TextBox差频值.Text = String.Format("{0:000.00000}", sft)
 
@@ -564,7 +564,6 @@ Partial Public Class Form1
 
     Private Sub ComboBox差频方向_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox差频方向.LostFocus
         Dim sft As Double
-        Dim ua As Integer
         If Not IsNumeric(TextBox差频值.Text) Then
             sft = 0
         Else
@@ -613,7 +612,6 @@ Partial Public Class Form1
 
         End If
         TextBox差频值.Text = String.Format("{0:000.00000}", sft)
-        Dim ua As Integer
         If IsNumeric(TextBox接收频率.Text) Then
             Select Case ComboBox差频方向.SelectedIndex
                 Case 0

@@ -7,7 +7,7 @@ Public Class 写频提示框
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Button1.Enabled = False
         Form1.Channel_Data_Write()
-        读频提示框.开始传输(&H55, F_WriteParrword)
+        读频提示框.开始传输(C_UART_COM_WRITEDATA, F_WriteParrword)
         If F_COM_TrueOrFlase Then Button1.Enabled = True
     End Sub
 

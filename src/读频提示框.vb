@@ -5,7 +5,7 @@ Public Class 读频提示框
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Button1.Enabled = False
-        开始传输(&H52, F_ReadParrword)
+        开始传输(C_UART_COM_READDATA, F_ReadParrword)
         If F_COM_TrueOrFlase Then Button1.Enabled = True
     End Sub
 
