@@ -12,18 +12,15 @@ Partial Public Class Form1
     ''' that array.
     ''' </summary>
     Public Sub Channel_Data_Read()
-        Dim n_curr_CHSUM As Integer
         Dim n_i As Integer
         Dim n As Integer
         Dim n_addr As Integer
-        Dim aByte(15) As Byte
-        Dim ch_voltage() As Byte
+        Dim serial_no() As Byte
 
-        n_curr_CHSUM = 0
         n_addr = 0
-        ReDim ch_voltage(5)
+        ReDim serial_no(5)
 
-        Dim status_gbk As String
+        Dim pass_hex As String
         Dim nchar8() As Byte
 
         ' The image is read one of three ways: user settings, only the programming password when
@@ -181,14 +178,14 @@ Partial Public Class Form1
                 ' RTrim drops them. Encoding.Default is the machine's ANSI code page, so bytes
                 ' above &H7F decode differently per locale.
                 n_addr = 40
-                ReDim ch_voltage(7)
+                ReDim serial_no(7)
                 For n = 0 To 7 Step 1
-                    ch_voltage(n) = Channel_Data_Byte(n + n_addr)
-                    If ch_voltage(n) = &HFF Then
-                        ch_voltage(n) = &H20
+                    serial_no(n) = Channel_Data_Byte(n + n_addr)
+                    If serial_no(n) = &HFF Then
+                        serial_no(n) = &H20
                     End If
                 Next
-                TextBox电子串号.Text = RTrim(System.Text.Encoding.Default.GetChars(ch_voltage))
+                TextBox电子串号.Text = RTrim(System.Text.Encoding.Default.GetChars(serial_no))
 
                 '频段模式
                 n_addr = 3200 + 160
@@ -198,13 +195,13 @@ Partial Public Class Form1
                 ' Each band password is three bytes shown as six hex digits, e.g. 12 34 56 gives
                 ' "12-34-56" and then "123456". The bytes at 3364 and 3368 are not read here.
                 n_addr = 3200 + 164
-                status_gbk = System.BitConverter.ToString(Channel_Data_Byte, n_addr + 1, 3)
-                status_gbk = status_gbk.Replace("-", "")
-                TextBox频段1密码.Text = status_gbk
+                pass_hex = System.BitConverter.ToString(Channel_Data_Byte, n_addr + 1, 3)
+                pass_hex = pass_hex.Replace("-", "")
+                TextBox频段1密码.Text = pass_hex
 
-                status_gbk = System.BitConverter.ToString(Channel_Data_Byte, n_addr + 5, 3)
-                status_gbk = status_gbk.Replace("-", "")
-                TextBox频段2密码.Text = status_gbk
+                pass_hex = System.BitConverter.ToString(Channel_Data_Byte, n_addr + 5, 3)
+                pass_hex = pass_hex.Replace("-", "")
+                TextBox频段2密码.Text = pass_hex
 
                 ' The first three characters of each band frequency; a band whose frequency is
                 ' erased or out of range leaves its box empty.
@@ -224,13 +221,11 @@ Partial Public Class Form1
                 TextBox显示写频密码.Text = System.Text.Encoding.Default.GetChars(nchar8)
             End If
         Else
-            n_addr = 16
             n_addr = &H80
             ' The band limits are at &H80 (128) and 132.
             TextBoxMaxFreqRang.Text = Channel_Freq(n_addr)
             TextBoxMinFreqRang.Text = Channel_Freq(n_addr + 4)
 
-            n_addr = 144
             n_addr = &HB0
             ' Seven raw voltage threshold bytes sit at &HB0 (176) to 182.
             TextBox待机低压.Text = Channel_Data_Byte(n_addr)
@@ -241,7 +236,6 @@ Partial Public Class Form1
             TextBox发射2级.Text = Channel_Data_Byte(n_addr + 5)
             TextBox发射最高电压.Text = Channel_Data_Byte(n_addr + 6)
 
-            n_addr = 186
             n_addr = &H260
             ' n_addr is &H260 (608). These frequencies are 16-bit with the high byte first, e.g.
             ' &H01 &H90 gives 400. The high-power bytes follow at 614..616, then mid at 617 and
@@ -266,7 +260,6 @@ Partial Public Class Form1
             n_addr = 624
             TextBox晶体偏差.Text = Channel_Data_Byte(n_addr)
 
-            n_addr = 80
             n_addr = 640
 
             ' From 640 each register is a 16-bit word with its high byte at slot+1 and its low
@@ -412,15 +405,11 @@ Partial Public Class Form1
             NumericUpDownwnmodu_th_l_n.Value = n And (Bit0 Or Bit1 Or Bit2 Or Bit3 Or Bit4 Or Bit5 Or Bit6)
             NumericUpDownmodu_th_h_n.Value = (n >> 7) And (Bit0 Or Bit1 Or Bit2 Or Bit3 Or Bit4 Or Bit5 Or Bit6)
 
-            n_addr = 1024
-            '----------------
             n_addr = 1024 + 32
             ' The squelch bytes hold 137 minus the shown value, e.g. a stored 37 shows as 100. The
             ' bytes at 1057 and 1065 are levels 1 and 9.
             TextBox调试静噪等级1级.Text = 137 - Channel_Data_Byte(n_addr + 1)
             TextBox调试静噪等级9级.Text = 137 - Channel_Data_Byte(n_addr + 9)
-            '----------------
-            n_addr = 1024 + 64
             '----------------
             n_addr = 1024 + 96
             TextBox调试VOX等级1级.Text = Channel_Data_Byte(n_addr + 0)
@@ -517,30 +506,6 @@ Partial Public Class Form1
 
             Next
 
-            n_addr = 1024 + 512
-            '----------------
-            n_addr = 1024 + 768
-            '----------------
-            n_addr = 1024 + 816
-            '----------------
-            n_addr = 1024 + 817
-            '----------------
-            n_addr = 1024 + 832
-            '----------------
-            n_addr = 1024 + 896
-            '----------------
-            n_addr = 1024 + 1280
-            '----------------
-            n_addr = 1024 + 1408
-            '----------------
-            n_addr = 1024 + 1416
-            '----------------
-            n_addr = 1024 + 1424
-            '----------------
-            n_addr = 1024 + 1792
-            '----------------
-            n_addr = 1024 + 1920
-            '----------------
             n_addr = 3200 + 36
 
             ' Spread band limits: band 1 is at 3236 and 3240, band 2 at 3244 and 3248.

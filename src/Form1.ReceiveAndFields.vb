@@ -36,14 +36,7 @@ Partial Public Class Form1
                     UART_Send_COM_START()
                 End If
             Case 1
-                Dim Ischeck As Boolean = False
-                Dim Temp1 As Byte = Get_XOR(Rsr232ReceivedBuffe, Rsr232Received_JS - 1)
-                If Rsr232ReceivedBuffe(I) = &HA2 Then
-                    Ischeck = False
-                Else
-                    Ischeck = True
-                End If
-                If Ischeck = True Then
+                If Rsr232ReceivedBuffe(0) <> C_UART_COM_TURE Then
                     Timer1.Enabled = False
                     Select Case Language
                         Case "en"
@@ -95,22 +88,22 @@ Partial Public Class Form1
                                 Rsr232SendBuffe(2) = RSR232Add
                                 Rsr232SendBuffe(3) = RSR232ByteJS
                                 ' Either debug flag bypasses the address redirects below.
-                                If F_Debugging = True Then GoTo Debugging1
-                                If F_Debugging_Type = True Then GoTo Debugging1
-                                Dim PC_Temp_Page As Integer = Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2)
+                                If F_Debugging = True Then GoTo NextAddress
+                                If F_Debugging_Type = True Then GoTo NextAddress
+                                Dim PC_Temp_Address As Integer = Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2)
                                 ' 3232 is page &H0C, address &HA0. Here the next frame is
                                 ' redirected to &H0CB8 with only 8 bytes.
-                                If PC_Temp_Page = 3232 Then
+                                If PC_Temp_Address = 3232 Then
                                     Rsr232SendBuffe(1) = &HC                   '所属组
                                     Rsr232SendBuffe(2) = &HB8
                                     Rsr232SendBuffe(3) = 8
-                                ElseIf PC_Temp_Page = 3232 + 16 Then
+                                ElseIf PC_Temp_Address = 3232 + 16 Then
                                     RSR232Page = &HC                   '所属组
                                     RSR232Add = &HC0
                                     Rsr232SendBuffe(1) = RSR232Page
                                     Rsr232SendBuffe(2) = RSR232Add
                                 End If
-Debugging1:
+NextAddress:
                                 Get_RSR232_Address()
                                 If F_RSR232_End = True Then
                                     Exit Sub
@@ -251,7 +244,6 @@ Debugging1:
     Public Function Channel_Name(ByVal Address As Integer)
         Dim Temp_TAB(5) As Byte
         Dim Temp_Name As String = ""
-        Dim RestoreInfo As String
         For i = 0 To 5
             ' A byte past the end of ASCII_TAB adds nothing. Trailing spaces are trimmed, so a
             ' name is at most 6 characters.
@@ -261,8 +253,7 @@ Debugging1:
                 Temp_Name = Temp_Name + ASCII_TAB(Channel_Data_Byte(i + Address))
             End If
         Next
-        RestoreInfo = RTrim(Temp_Name)
-        Return RestoreInfo
+        Return RTrim(Temp_Name)
     End Function
 
     Public Function CTCSS_DCS_Freq(ByVal Address As Integer, ByVal Temp_Name As String)
@@ -316,12 +307,12 @@ Debugging1:
 
     Public Sub Channel_Freq_Write(ByVal Address As Integer, ByVal Temp_Value As Double)
         Dim Temp_TAB(3) As Byte
-        Dim Temp_Name As UInteger
+        Dim Temp_Hz As UInteger
 
         ' MHz to Hz. The assignment to UInteger rounds to the nearest whole number. A negative
         ' value, or one above 4294.967295, throws OverflowException.
-        Temp_Name = Temp_Value * 1000000
-        Temp_TAB = BitConverter.GetBytes(Temp_Name)
+        Temp_Hz = Temp_Value * 1000000
+        Temp_TAB = BitConverter.GetBytes(Temp_Hz)
         Channel_Data_Byte(Address + 0) = Temp_TAB(3)
         Channel_Data_Byte(Address + 1) = Temp_TAB(2)
         Channel_Data_Byte(Address + 2) = Temp_TAB(1)
@@ -331,10 +322,10 @@ Debugging1:
 
     Public Sub SFT_Freq_Write(ByVal Address As Integer, ByVal Temp_Value As Double)
         Dim Temp_TAB(3) As Byte
-        Dim Temp_Name As UInteger
+        Dim Temp_Hz As UInteger
 
-        Temp_Name = Temp_Value * 1000000
-        Temp_TAB = BitConverter.GetBytes(Temp_Name)
+        Temp_Hz = Temp_Value * 1000000
+        Temp_TAB = BitConverter.GetBytes(Temp_Hz)
         Channel_Data_Byte(Address + 0) = Temp_TAB(3)
         Channel_Data_Byte(Address + 1) = Temp_TAB(2)
         Channel_Data_Byte(Address + 2) = Temp_TAB(1)
@@ -355,10 +346,10 @@ Debugging1:
             If "D" = Mid(Temp_string, 1, 1) Then
                 ' Text must be "D", three octal digits, then "N" or "I". A shorter string throws
                 ' at Substring(4, 1).
-                Temp_Value = Temp_string.ToString.Substring(1, 3)
+                Temp_Value = Temp_string.Substring(1, 3)
                 Channel_Data_Byte(Address + 1) = CLng("&H" & Hex("&O" & Temp_Value)) And &HFF
                 Channel_Data_Byte(Address + 0) = (CLng("&H" & Hex("&O" & Temp_Value)) And &HFF00) >> 8
-                If "N" = Temp_string.ToString.Substring(4, 1) Then
+                If "N" = Temp_string.Substring(4, 1) Then
                     ' &H28 sets the DCS flag. &HA8 sets the DCS flag plus the inversion bit &H80.
                     ' Bit 8 of the code, for codes above octal 377, stays in bit 0 of this byte.
                     Channel_Data_Byte(Address + 0) += &H28   '正极性
@@ -408,7 +399,7 @@ Debugging1:
         Else
             ' Bytes come from the system default code page. Text shorter than three bytes is
             ' padded with FF, so empty text gives FF FF FF.
-            temp_tab = System.Text.Encoding.Default.GetBytes(TextBox写频密码.Text.ToString)
+            temp_tab = System.Text.Encoding.Default.GetBytes(TextBox写频密码.Text)
             For i = 0 To 2
                 If i > UBound(temp_tab) Then
                     Parrword_Byte_Tab(i) = &HFF
@@ -432,13 +423,12 @@ Debugging1:
     End Function
     Function GetASCIIIndex(ByVal TEMP_String As String)
         Dim i As Integer
-        Dim Temp As Byte = 255
         For i = 0 To UBound(ASCII_TAB)
             If TEMP_String = ASCII_TAB(i) Then
                 Return i
             End If
         Next
-        Return Temp
+        Return 255
     End Function
     Function GetDTMFNum(ByVal Temp As Byte)
         For i = 0 To UBound(DTMF_Disp_TBL)
@@ -452,7 +442,6 @@ Debugging1:
     End Function
 
     Sub CHStatus_Write(ByVal CHNo As Integer, ByVal COM As String, ByVal Address As Integer)
-        Dim B As Byte
         Dim TempTab() As Byte = {&H80, &H40, &H20, &H10, &H8, &H4, &H2, &H1}
         ' Eight channels per byte, channel 0 in the top bit. Example: channel 10 uses byte Address
         ' + 1, mask &H20. Any other COM text leaves the byte unchanged.
@@ -524,9 +513,9 @@ Debugging1:
             End If
             Temp_TAB(Temp_ID) = TONEDelay
 
-            GoTo Goto1
+            GoTo CheckModifier
 
-Goto2:
+ApplyModifier:
             If TEMP_String.Chars(I) = "-" Then
                 ' "-" adds one TONEDelay, "_" halves the duration, and "." multiplies it by 1.5.
                 ' Each modifier applies to the note just read.
@@ -538,9 +527,9 @@ Goto2:
             End If
             I += 1
 
-Goto1:
+CheckModifier:
             If (TEMP_String.Chars(I) = "-") Or (TEMP_String.Chars(I) = "_") Or (TEMP_String.Chars(I) = ".") Then
-                GoTo Goto2
+                GoTo ApplyModifier
             End If
             Temp_ID += 1
         Loop

@@ -47,34 +47,32 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Fills 80 channel records of 16 bytes each, starting at Tbyte, so Tbyte through Tbyte + 1279
-    ''' is written. Bytes 0-3 and 4-7 take the same frequency, bytes 8-11 are set to 255, byte 12 to
-    ''' 52 and byte 13 to 0.
+    ''' Fills 80 channel records of 16 bytes each, starting at Address, so Address through
+    ''' Address + 1279 is written. Bytes 0-3 and 4-7 take the same frequency, bytes 8-11 are set
+    ''' to 255, byte 12 to 52 and byte 13 to 0.
     ''' </summary>
-    Public Sub BandFreqReset(ByVal Tbyte As Integer, ByVal Tint As Double)
-        Dim U_temp As Double
+    Public Sub BandFreqReset(ByVal Address As Integer, ByVal Freq As Double)
         Dim Index As Integer
-        U_temp = Tint
 
-        ' Record Index starts at Tbyte + Index * 16. For example, Index 2 starts at Tbyte + 32.
+        ' Record Index starts at Address + Index * 16. For example, Index 2 starts at Address + 32.
         For Index = 0 To 79
             'Channel_LOCK写接收信道
-            Channel_Freq_Write((Tbyte + (Index * 16)), U_temp)
+            Channel_Freq_Write((Address + (Index * 16)), Freq)
             '写发射信道
-            Channel_Freq_Write((Tbyte + (Index * 16)) + 4, U_temp)
+            Channel_Freq_Write((Address + (Index * 16)) + 4, Freq)
             '解码
-            Channel_Data_Byte((Tbyte + (Index * 16)) + 9) = 255
-            Channel_Data_Byte((Tbyte + (Index * 16)) + 8) = 255
-            Channel_Data_Byte((Tbyte + (Index * 16)) + 11) = 255
-            Channel_Data_Byte((Tbyte + (Index * 16)) + 10) = 255
+            Channel_Data_Byte((Address + (Index * 16)) + 9) = 255
+            Channel_Data_Byte((Address + (Index * 16)) + 8) = 255
+            Channel_Data_Byte((Address + (Index * 16)) + 11) = 255
+            Channel_Data_Byte((Address + (Index * 16)) + 10) = 255
             '设置发射功率
-            Channel_Data_Byte((Tbyte + (Index * 16)) + 12) = 52
+            Channel_Data_Byte((Address + (Index * 16)) + 12) = 52
             '宽窄带 与 扫描添加
-            Channel_Data_Byte((Tbyte + (Index * 16)) + 13) = 0
-            ' Each channel is 0.0125 above the previous one. With Tint = 245.0 the 80th channel
+            Channel_Data_Byte((Address + (Index * 16)) + 13) = 0
+            ' Each channel is 0.0125 above the previous one. With Freq = 245.0 the 80th channel
             ' gets 245.0 + 79 * 0.0125 = 245.9875, the same upper value that type mode 0 shows as
             ' its range.
-            U_temp = U_temp + 0.0125
+            Freq = Freq + 0.0125
         Next
     End Sub
     ''' <summary>
@@ -142,7 +140,7 @@ Partial Public Class Form1
         If ((e.FormattedValue = "") Or (Column亚音频编码.Items.IndexOf(e.FormattedValue) = 0)) Then
             Exit Sub
         End If
-        Dim tempurature As Double
+        Dim tone As Double
         Dim StrData As String
         ' A digital code must be five characters: "D", three more characters, and then "N" or "I".
         ' Any other shape is left without adding it to the lists.
@@ -162,20 +160,18 @@ Partial Public Class Form1
             Else
                 Exit Sub
             End If
-            StrData = StrData
         Else
             Try
-                tempurature = CDbl(e.FormattedValue)
+                tone = CDbl(e.FormattedValue)
             Catch ex As Exception
                 Exit Sub
             End Try
             ' Analog tones must lie between 63 and 254.1. They are stored with one decimal, so 100
             ' becomes "100.0" and 88.5 stays "88.5".
-            If tempurature > 254.1 Or tempurature < 63 Then
-                StrData = Column亚音频解码.Items.Item(0)
+            If tone > 254.1 Or tone < 63 Then
                 Exit Sub
             End If
-            StrData = String.Format("{0:###.0}", tempurature)
+            StrData = String.Format("{0:###.0}", tone)
         End If
         If DataGridView1.CurrentCell.ColumnIndex = 2 Then
 
@@ -225,7 +221,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ComboBox亚音频解码_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频解码.Validating
         Dim StrData As String
-        Dim tempurature As Double
+        Dim tone As Double
         StrData = Me.ComboBox亚音频解码.Text
         If (StrData.StartsWith("D", StringComparison.Ordinal)) Then
 
@@ -243,17 +239,17 @@ Partial Public Class Form1
 
         Else
             Try
-                tempurature = CDbl(StrData)
+                tone = CDbl(StrData)
             Catch ex As Exception
                 Me.ComboBox亚音频解码.Text = Me.ComboBox亚音频解码.Items.Item(0)
                 Exit Sub
             End Try
 
-            If tempurature > 254.1 Or tempurature < 63 Then
+            If tone > 254.1 Or tone < 63 Then
                 Me.ComboBox亚音频解码.Text = Me.ComboBox亚音频解码.Items.Item(0)
                 Exit Sub
             End If
-            Me.ComboBox亚音频解码.Text = String.Format("{0:###.0}", tempurature)
+            Me.ComboBox亚音频解码.Text = String.Format("{0:###.0}", tone)
         End If
     End Sub
     Private Sub ComboBox亚音频解码_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频解码.KeyPress
@@ -268,7 +264,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ComboBox亚音频编码_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频编码.Validating
         Dim StrData As String
-        Dim tempurature As Double
+        Dim tone As Double
         StrData = Me.ComboBox亚音频编码.Text
         If (StrData.StartsWith("D", StringComparison.Ordinal)) Then
 
@@ -286,17 +282,17 @@ Partial Public Class Form1
 
         Else
             Try
-                tempurature = CDbl(StrData)
+                tone = CDbl(StrData)
             Catch ex As Exception
                 Me.ComboBox亚音频编码.Text = Me.ComboBox亚音频编码.Items.Item(0)
                 Exit Sub
             End Try
 
-            If tempurature > 254.1 Or tempurature < 63 Then
+            If tone > 254.1 Or tone < 63 Then
                 Me.ComboBox亚音频编码.Text = Me.ComboBox亚音频编码.Items.Item(0)
                 Exit Sub
             End If
-            Me.ComboBox亚音频编码.Text = String.Format("{0:###.0}", tempurature)
+            Me.ComboBox亚音频编码.Text = String.Format("{0:###.0}", tone)
         End If
     End Sub
 #End Region
@@ -394,9 +390,7 @@ Partial Public Class Form1
     ''' and the last entry is selected.
     ''' </summary>
     Private Sub ComboBox频段数_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox频段数.SelectedIndexChanged
-        Dim tabIndex As Integer
-        tabIndex = Me.ComboBox频段数.SelectedIndex
-        Select Case tabIndex
+        Select Case Me.ComboBox频段数.SelectedIndex
             Case 0    '频段数为 1
 
                 '频段号添加并设置
@@ -475,11 +469,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub 恢复出厂设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 恢复出厂设置ToolStripMenuItem.Click
         '恢复出厂设置
-        Dim Index As Integer = 0
+        Dim Index As Integer
         Dim FrequRange As Double
         '参数放在此区
         Type_Option_Reset() '程序默认值、出场设置
-        Index = 0
         ' The string is converted implicitly to Double. Text that is not numeric throws
         ' InvalidCastException.
         FrequRange = (TextBoxMinFreqRang.Text)
@@ -498,7 +491,7 @@ Partial Public Class Form1
                 DataGridView1.Item("ColumnDTMF", Index).Value = ColumnDTMF.Items.Item(0)
                 DataGridView1.Item("Column倒频", Index).Value = Column倒频.Items.Item(0)
                 ' Channel aliases run from "CH.001" to "CH.080".
-                DataGridView1.Item("Column信道别名", Index).Value = ("CH." + (String.Format("{0:000}", Index + 1)).ToString)
+                DataGridView1.Item("Column信道别名", Index).Value = "CH." + String.Format("{0:000}", Index + 1)
                 FrequRange = FrequRange + 0.0125
             Else
                 DataGridView1.Item("Column接收频率", Index).Value = ""
@@ -520,7 +513,6 @@ Partial Public Class Form1
     ''' Every mode other than 0 disables all band controls except the band 1 password.
     ''' </summary>
     Private Sub ComboBoxSpread_Type_Mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxSpread_Type_Mode.SelectedIndexChanged
-        Dim IndexTAB As Integer
 
         Type_Mode = ComboBoxSpread_Type_Mode.SelectedIndex       '扩频当前不频段
 
@@ -544,8 +536,7 @@ Partial Public Class Form1
         ' The range presets are applied only while F_Type_Mode is true.
         If F_Type_Mode = True Then          '为处理   显示范围
 
-            IndexTAB = ComboBoxSpread_Type_Mode.SelectedIndex
-            Select Case IndexTAB
+            Select Case ComboBoxSpread_Type_Mode.SelectedIndex
                 Case 0
                     ' TextBoxMinFreqRang must be set before the factory reset below, because the
                     ' reset reads its first channel frequency from that box.

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-''' <summary>Issues 7 and 11: the settings boxes' own key and leave rules, as the user types into them.</summary>
+''' <summary>The settings boxes' own key and leave rules, as the user types into them.</summary>
 <Collection("Program")>
 Public Class InputTests
 

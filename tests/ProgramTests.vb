@@ -1,6 +1,6 @@
 Imports SMP328U04
 
-''' <summary>Issue 2: the program starts, switches language, and its file and grid jobs work.</summary>
+''' <summary>The program starts, switches language, and its file and grid jobs work.</summary>
 <Collection("Program")>
 Public Class ProgramTests
 

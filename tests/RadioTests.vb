@@ -1,6 +1,6 @@
 Imports SMP328U04
 
-''' <summary>Issue 3: reading from the stand-in radio through the read prompt.</summary>
+''' <summary>Reading from the stand-in radio through the read prompt.</summary>
 <Collection("Program")>
 Public Class RadioTests
 

@@ -1,6 +1,6 @@
 Imports SMP328U04
 
-''' <summary>Issue 4: writing the form into the stand-in radio through the write prompt.</summary>
+''' <summary>Writing the form into the stand-in radio through the write prompt.</summary>
 <Collection("Program")>
 Public Class WriteTests
 
